@@ -79,9 +79,9 @@ Public Class 印刷クラス
         End If
         Select Case 引縦横指定
 
-            Case 縦横指定.ヨコ
-                モジュ_PD.DefaultPageSettings.Landscape = False 'A4-ok
             Case 縦横指定.タテ
+                モジュ_PD.DefaultPageSettings.Landscape = False 'A4-ok
+            Case 縦横指定.ヨコ
                 モジュ_PD.DefaultPageSettings.Landscape = True 'A4-ok
             ' Orientation follows the image: portrait only when taller than wide, so square images
             ' print landscape.
