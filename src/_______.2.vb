@@ -868,6 +868,15 @@ Public Class 範囲選択パネル
     End Sub
 
     Private Sub 範囲選択パネル_Closing(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles Me.Closing
+        If My.Settings.閉じる確認をする Then
+            Timer2.Enabled = False
+            Using 確認 As New 確認フォーム
+                If 確認.ShowDialog(Me) <> DialogResult.Yes Then
+                    e.Cancel = True
+                    Exit Sub
+                End If
+            End Using
+        End If
         If プラ_フルスクリーンモードです Then
         Else
             Select Case Me.WindowState
