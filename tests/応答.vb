@@ -1,0 +1,58 @@
+''' <summary>
+''' Test helpers: settings set before a job, and the test's own answers to the modal windows that
+''' the job opens.
+''' </summary>
+Friend Module 応答
+    ''' <summary>Every setting back to its default; the scan screen closes without asking.</summary>
+    Sub 設定初期化()
+        My.Settings.Reset()
+        My.Settings.閉じる確認をする = False
+        My.Settings.判定直前確認しない = True
+        オリジナル.Default.Reset()
+        共通コマンドモニタリスト更新()
+    End Sub
+
+    ''' <summary>Runs 手順 on the first shown form that 条件 picks, from the message loop of its
+    ''' modal window.</summary>
+    Sub 答える(条件 As Func(Of Form, Boolean), 手順 As Action(Of Form))
+        Dim 時計 As New Timer With {.Interval = 50}
+        AddHandler 時計.Tick, Sub()
+                                For Each f As Form In Application.OpenForms
+                                    If f.Visible AndAlso 条件(f) Then
+                                        時計.Dispose()
+                                        手順(f)
+                                        Return
+                                    End If
+                                Next
+                            End Sub
+        時計.Start()
+    End Sub
+
+    Sub 答える(Of T As Form)(手順 As Action(Of T))
+        答える(Function(f) TypeOf f Is T, Sub(f) 手順(CType(f, T)))
+    End Sub
+
+    ''' <summary>Presses the button of a message box that gives 答え.</summary>
+    Sub メッセージに答える(Optional 答え As DialogResult = DialogResult.OK)
+        答える(Function(f) f.GetType().Name = "MessageBoxForm",
+            Sub(f) ボタン(f, 答え).PerformClick())
+    End Sub
+
+    Function ボタン(f As Control, 答え As DialogResult) As Button
+        For Each c As Control In f.Controls
+            If TypeOf c Is Button AndAlso CType(c, Button).DialogResult = 答え Then Return c
+        Next
+        Return Nothing
+    End Function
+
+    ''' <summary>A private member of the program's object, read or called as its own code does.</summary>
+    Function 内部(対象 As Object, 名前 As String, ParamArray 引数 As Object()) As Object
+        Dim 型 As Type = 対象.GetType()
+        Const 全部 = Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public
+        Dim f = 型.GetField(名前, 全部)
+        If f IsNot Nothing Then Return f.GetValue(対象)
+        Dim p = 型.GetProperty(名前, 全部)
+        If p IsNot Nothing Then Return p.GetValue(対象)
+        Return 型.GetMethod(名前, 全部).Invoke(対象, 引数)
+    End Function
+End Module
