@@ -111,17 +111,24 @@ Public Module 画像処理
     Public Function 画像保存(ByVal 画像 As Image, ByVal パス As String) As String
         Select Case IO.Path.GetExtension(パス).ToLower
             Case ".bmp"
-                画像.Save(パス, ImageFormat.Bmp)
+                画像.Save(区切り統一(パス), ImageFormat.Bmp)
             Case ".gif"
-                画像.Save(パス, ImageFormat.Gif)
+                画像.Save(区切り統一(パス), ImageFormat.Gif)
             Case Else
-                画像.Save(パス, ImageFormat.Jpeg)
+                画像.Save(区切り統一(パス), ImageFormat.Jpeg)
         End Select
         Return パス
     End Function
 
     Public Function PDF保存(ByVal 画像 As Image, ByVal パス As String, ByVal 縦横 As Integer) As String
-        印刷オブジェクト.PDFで印刷(画像, パス, 縦横)
+        印刷オブジェクト.PDFで印刷(画像, 区切り統一(パス), 縦横)
         Return パス
+    End Function
+
+    ''' <summary>
+    ''' 保存先フォルダのパスは「\」で組まれているので、この環境のフォルダ区切りにそろえる。
+    ''' </summary>
+    Private Function 区切り統一(ByVal パス As String) As String
+        Return パス.Replace("\"c, IO.Path.DirectorySeparatorChar)
     End Function
 End Module
