@@ -32,15 +32,17 @@ Friend Module 応答
         答える(Function(f) TypeOf f Is T, Sub(f) 手順(CType(f, T)))
     End Sub
 
-    ''' <summary>Presses the button of a message box that gives 答え.</summary>
-    Sub メッセージに答える(Optional 答え As DialogResult = DialogResult.OK)
+    ''' <summary>Presses the button of a message box that reads 答え.</summary>
+    Sub メッセージに答える(Optional 答え As String = "OK")
         答える(Function(f) f.GetType().Name = "MessageBoxForm",
             Sub(f) ボタン(f, 答え).PerformClick())
     End Sub
 
-    Function ボタン(f As Control, 答え As DialogResult) As Button
+    Function ボタン(f As Control, 文字 As String) As Button
         For Each c As Control In f.Controls
-            If TypeOf c Is Button AndAlso CType(c, Button).DialogResult = 答え Then Return c
+            If TypeOf c Is Button AndAlso c.Text = 文字 Then Return c
+            Dim 中 = ボタン(c, 文字)
+            If 中 IsNot Nothing Then Return 中
         Next
         Return Nothing
     End Function
