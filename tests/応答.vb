@@ -4,7 +4,12 @@
 ''' </summary>
 Friend Module 応答
     ''' <summary>Every setting back to its default; the scan screen closes without asking.</summary>
+    Private ReadOnly 待つ答え As New List(Of Timer)
+
     Sub 設定初期化()
+        ' An answer that an earlier test left waiting is dropped.
+        待つ答え.ForEach(Sub(t) t.Dispose())
+        待つ答え.Clear()
         My.Settings.Reset()
         My.Settings.閉じる確認をする = False
         My.Settings.判定直前確認しない = True
@@ -16,6 +21,7 @@ Friend Module 応答
     ''' modal window.</summary>
     Sub 答える(条件 As Func(Of Form, Boolean), 手順 As Action(Of Form))
         Dim 時計 As New Timer With {.Interval = 50}
+        待つ答え.Add(時計)
         AddHandler 時計.Tick, Sub()
                                 For Each f As Form In Application.OpenForms
                                     If f.Visible AndAlso 条件(f) Then
