@@ -5,7 +5,7 @@ Public Class メイン窓Tests
     Shared Function 開いた窓() As メイン窓
         設定初期化()
         My.Settings.初期画面表示しない = True
-        Dim 窓 As New メイン窓()
+        Dim 窓 = 片付け付き(New メイン窓())
         窓.Show()
         Application.DoEvents()
         Return 窓
@@ -16,7 +16,7 @@ Public Class メイン窓Tests
         設定初期化()
         Dim アプリ As New My.MyApplication()
         内部(アプリ, "OnCreateMainForm")
-        Using 窓 As Form = 内部(アプリ, "MainForm")
+        Using 窓 As Form = 片付け付き(CType(内部(アプリ, "MainForm"), Form))
             Assert.IsType(Of メイン窓)(窓)
             Dim 版 = GetType(メイン窓).Assembly.GetName().Version.ToString()
             Assert.Equal("画面そのまま印刷。。。＿VER" & 版, 窓.Text)
@@ -27,7 +27,7 @@ Public Class メイン窓Tests
     Sub 起動_初回は初期窓のはじめるを保存し_キーを登録する()
         設定初期化()
         答える(Of 初期窓)(Sub(f) f.Button1.PerformClick())
-        Using 窓 As New メイン窓()
+        Using 窓 = 片付け付き(New メイン窓())
             窓.Show()
             Application.DoEvents()
             Assert.True(My.Settings.初期画面表示しない)
@@ -40,7 +40,7 @@ Public Class メイン窓Tests
         設定初期化()
         My.Settings.初期画面表示しない = True
         My.Settings.ホットキー番号 = 6
-        Using 窓 As New メイン窓()
+        Using 窓 = 片付け付き(New メイン窓())
             窓.Show()
             Application.DoEvents()
             Assert.EndsWith("Ctrl+Shift+Z", 窓.TBスタート今すぐ.Text)
@@ -49,7 +49,7 @@ Public Class メイン窓Tests
             Assert.Equal(New IntPtr(6 Or (CInt(Keys.Z) << 16)), キー.LParam)
         End Using
         My.Settings.ホットキー番号 = 9
-        Using 窓 As New メイン窓()
+        Using 窓 = 片付け付き(New メイン窓())
             窓.Show()
             Application.DoEvents()
             Assert.EndsWith("Ctrl+F7", 窓.TBスタート今すぐ.Text)

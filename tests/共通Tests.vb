@@ -17,7 +17,7 @@ Public Class 共通Tests
     <Fact>
     Sub 今日の保存先_保存先ごとのフォルダで不明はデスクトップ()
         設定初期化()
-        Call New メイン窓().Dispose() ' the main window works out the Downloads folder at start
+        片付け付き(New メイン窓()).Dispose() ' the main window works out the Downloads folder at start
         Dim 今日 = "_●今日の作業フォルダ\●" & DateTime.Now.ToString("yyyy-MM-dd") & "\"
         Dim 期待 = {モジュパスダウンロード, モジュパスデスクトップ, モジュパスドキュメント, モジュパスデスクトップ}
         For Each 番号 In {0, 1, 2, 9}

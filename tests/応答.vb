@@ -53,6 +53,17 @@ Friend Module 応答
         Return Nothing
     End Function
 
+    Private ReadOnly 残る箱 As New List(Of ToolStripTextBox)
+
+    ''' <summary>Mono leaves a context menu's text box to the finalizer, which fails once the display
+    ''' is gone: the window's text boxes are disposed before the test run ends.</summary>
+    Function 片付け付き(Of T As Form)(窓 As T) As T
+        If 残る箱.Count = 0 Then AddHandler AppDomain.CurrentDomain.ProcessExit, Sub() 残る箱.ForEach(Sub(b) b.Dispose())
+        Const 全部 = Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic
+        残る箱.AddRange(窓.GetType().GetFields(全部).Select(Function(f) f.GetValue(窓)).OfType(Of ToolStripTextBox)())
+        Return 窓
+    End Function
+
     ''' <summary>A private member of the program's object, read or called as its own code does.</summary>
     Function 内部(対象 As Object, 名前 As String, ParamArray 引数 As Object()) As Object
         Dim 型 As Type = 対象.GetType()

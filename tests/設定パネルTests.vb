@@ -50,18 +50,25 @@ Public Class 設定パネルTests
     <Fact>
     Sub モニター倍率_モニターを選び150で保存し_もう一度開く()
         設定初期化()
+        Dim 開いた As New List(Of Form)
         Using p As New 設定パネル()
             p.Show()
             答える(Of モニター選択ダイアログ)(Sub(d)
+                                         開いた.Add(片付け付き(d))
                                          内部(d, "モニターダイアログ呼び出し", d.画面パネル.Controls(0), EventArgs.Empty)
                                          メッセージに答える()
                                          答える(Function(f) f IsNot d AndAlso TypeOf f Is モニター選択ダイアログ,
-                                             Sub(f) CType(f, モニター選択ダイアログ).Cancel_Button.PerformClick())
+                                             Sub(f)
+                                                 開いた.Add(片付け付き(CType(f, モニター選択ダイアログ)))
+                                                 CType(f, モニター選択ダイアログ).Cancel_Button.PerformClick()
+                                             End Sub)
                                          d.ボタン150.PerformClick()
                                      End Sub)
             p.Button3.PerformClick()
             Assert.Equal(150, オリジナル.Default.モニタリスト(0).表示倍率)
             Assert.Equal(Screen.PrimaryScreen.Bounds.Width * 3 \ 2, モジュ全画面レクトWIN座標倍率反映.Width)
         End Using
+        Assert.Equal(2, 開いた.Count)
+        開いた.ForEach(Sub(f) f.Dispose())
     End Sub
 End Class
