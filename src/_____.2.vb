@@ -31,7 +31,7 @@ Public Class 印刷クラス
     Public Sub ノーマル写真印刷(ByVal 引画像 As Image, ByVal 引縦横指定 As Integer)
         Dim 判定ページセット必要 As Boolean = True
 
-        プラ_印刷イメージ = 引画像
+        プラ_印刷イメージ = New Bitmap(引画像)
 
         モジュ_PD.DocumentName = "画面そのまま印刷。。。"
         Dim PrintDialog001 As New System.Windows.Forms.PrintDialog
@@ -119,8 +119,8 @@ Public Class 印刷クラス
         End If
     End Sub
     ''' <summary>
-    ''' The whole image goes on one page and is then disposed, so a caller's image can't be reused
-    ''' after printing.
+    ''' The whole image goes on one page; the print's own copy is then disposed, and the caller's image
+    ''' stays usable after printing.
     ''' </summary>
     Private Sub ノーマル印刷処理単数(ByVal sender As Object, ByVal e As PrintPageEventArgs)
 

@@ -33,8 +33,6 @@ Public Class 範囲選択パネル
     Dim プラ縦横指定 As Integer = -1
 
     Public Sub New(引フルスクリーンモードです As Boolean)
-        ' The last screen's image may have been disposed by its print; this screen shows its own.
-        モジュ今表示モニターpx画像 = Nothing
         InitializeComponent()
 
         KeyPreview = True
