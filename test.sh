@@ -10,4 +10,4 @@ bash stubs/printers.sh
 dotnet build tests/GAMEPURI.Tests.vbproj -nologo -v q
 RUNNER=~/.nuget/packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe
 export HOME="$(mktemp -d)" LD_LIBRARY_PATH="$PWD/stubs/build" MONO_IOMAP=all
-xvfb-run -a -s "-screen 0 1280x800x24" mono "$RUNNER" tests/bin/Debug/net48/GAMEPURI.Tests.dll -parallel none -noappdomain "$@"
+timeout 1200 xvfb-run -a -s "-screen 0 1280x800x24" mono "$RUNNER" tests/bin/Debug/net48/GAMEPURI.Tests.dll -parallel none -noappdomain "$@"
