@@ -109,14 +109,14 @@ Public Module 画像処理
     '   保存（パスの拡張子は パス取得保存ファイルパス が付けたもの）
     '-----------------------------------------------------------------------
     Public Function 画像保存(ByVal 画像 As Image, ByVal パス As String) As String
+        Dim 形式 As ImageFormat = ImageFormat.Jpeg
         Select Case IO.Path.GetExtension(パス).ToLower
             Case ".bmp"
-                画像.Save(区切り統一(パス), ImageFormat.Bmp)
+                形式 = ImageFormat.Bmp
             Case ".gif"
-                画像.Save(区切り統一(パス), ImageFormat.Gif)
-            Case Else
-                画像.Save(区切り統一(パス), ImageFormat.Jpeg)
+                形式 = ImageFormat.Gif
         End Select
+        画像.Save(区切り統一(パス), 形式)
         Return パス
     End Function
 
