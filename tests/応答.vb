@@ -3,9 +3,9 @@
 ''' the job opens.
 ''' </summary>
 Friend Module 応答
-    ''' <summary>Every setting back to its default; the scan screen closes without asking.</summary>
     Private ReadOnly 待つ答え As New List(Of Timer)
 
+    ''' <summary>Every setting back to its default; the scan screen closes without asking.</summary>
     Sub 設定初期化()
         ' An answer that an earlier test left waiting is dropped.
         待つ答え.ForEach(Sub(t) t.Dispose())
@@ -55,10 +55,13 @@ Friend Module 応答
 
     Private ReadOnly 残る箱 As New List(Of ToolStripTextBox)
 
+    Sub New()
+        AddHandler AppDomain.CurrentDomain.ProcessExit, Sub() 残る箱.ForEach(Sub(b) b.Dispose())
+    End Sub
+
     ''' <summary>Mono leaves a context menu's text box to the finalizer, which fails once the display
     ''' is gone: the window's text boxes are disposed before the test run ends.</summary>
     Function 片付け付き(Of T As Form)(窓 As T) As T
-        If 残る箱.Count = 0 Then AddHandler AppDomain.CurrentDomain.ProcessExit, Sub() 残る箱.ForEach(Sub(b) b.Dispose())
         Const 全部 = Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic
         残る箱.AddRange(窓.GetType().GetFields(全部).Select(Function(f) f.GetValue(窓)).OfType(Of ToolStripTextBox)())
         Return 窓
