@@ -312,7 +312,7 @@ Public Class メイン窓
 
     Protected Overrides Sub WndProc(ByRef m As Message)
         If プラ二重起動防止スキャン中です Then Return
-        My.Settings.タイマー時間 = 0
+        If m.Msg = &H312 Then My.Settings.タイマー時間 = 0
         ' &H312 is WM_HOTKEY, and its LParam holds the modifiers and key. The hotkey objects are
         ' read only for this message, which arrives only after the keys are registered.
         If m.Msg = &H312 AndAlso m.LParam = hotkeySTART.LParam Then

@@ -72,17 +72,25 @@ Public Class メイン窓Tests
     End Sub
 
     <Fact>
-    Sub タイマースキャン_ボタンで取りやめ_数え終わるとスキャン()
+    Sub タイマースキャン_選んだ秒から数え終わるとスキャン_ボタンで取りやめ()
         Using 窓 = 開いた窓()
             モジュ全体スキャン = Nothing
-            答える(Of タイマー窓)(Sub(t) t.Button1.PerformClick())
+            Dim 始め As String = Nothing
+            答える(Of タイマー窓)(Sub(t)
+                                  始め = t.L残時間.Text
+                                  ' A countdown from any other value would not end on its own.
+                                  If 始め <> "3" Then t.Button1.PerformClick()
+                              End Sub)
+            答える(Of 範囲選択パネル)(Sub(p) p.Close())
             窓.CMSタイマー3.PerformClick()
-            Assert.Null(モジュ全体スキャン)
+            Assert.Equal("3", 始め)
+            Assert.NotNull(モジュ全体スキャン)
             Assert.Equal(0, My.Settings.タイマー時間)
 
-            答える(Of 範囲選択パネル)(Sub(p) p.Close())
+            モジュ全体スキャン = Nothing
+            答える(Of タイマー窓)(Sub(t) t.Button1.PerformClick())
             窓.CMSタイマー1.PerformClick()
-            Assert.NotNull(モジュ全体スキャン)
+            Assert.Null(モジュ全体スキャン)
         End Using
     End Sub
 
