@@ -78,7 +78,7 @@ Public Class メイン窓Tests
             Dim 始め As String = Nothing
             答える(Of タイマー窓)(Sub(t)
                                   始め = t.L残時間.Text
-                                  ' A countdown from any other value would not end on its own.
+                                  ' Any other start is cancelled, as one from 0 or below never ends on its own.
                                   If 始め <> "3" Then t.Button1.PerformClick()
                               End Sub)
             答える(Of 範囲選択パネル)(Sub(p) p.Close())
