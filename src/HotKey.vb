@@ -10,9 +10,10 @@ Class HotKey
         Me.hWnd = hWnd
         Me.id = id
         ' Keys holds the key code in the low 16 bits and modifier flags in the high 16 bits; for
-        ' example, Keys.Control Or Keys.P (&H20050) gives keyValue &H50 and modifiers 2.
+        ' example, Keys.Control Or Keys.P (&H20050) gives keyValue &H50 and modifiers 2. Shift and
+        ' Alt trade places: the hotkey flags are Alt 1, Control 2, Shift 4.
         Dim keyValue As Integer = key And Not (-65536)
-        Dim modifiers As Integer = (key And -65536) >> 16
+        Dim modifiers As Integer = ((key And Keys.Shift) >> 14) Or ((key And Keys.Control) >> 16) Or ((key And Keys.Alt) >> 18)
         ' Packs modifiers in the low word and the key in the high word, the same layout WM_HOTKEY
         ' delivers in its lParam.
         _lParam = New IntPtr(modifiers Or keyValue << 16)

@@ -384,8 +384,8 @@ Public Class メイン窓
                         hotkeySTART = New HotKey(Handle, 0, Keys.U Or Keys.Control)
                         hotkeyFULL = New HotKey(Handle, 0, Keys.I Or Keys.Control)
                     Case 6
-                        hotkeySTART = New HotKey(Handle, 0, Keys.Z Or Keys.Control Or Keys.Alt)
-                        hotkeyFULL = New HotKey(Handle, 0, Keys.X Or Keys.Control Or Keys.Alt)
+                        hotkeySTART = New HotKey(Handle, 0, Keys.Z Or Keys.Control Or Keys.Shift)
+                        hotkeyFULL = New HotKey(Handle, 0, Keys.X Or Keys.Control Or Keys.Shift)
                     Case Else
                         ' An unknown number is reset to 1 and saved, but no hotkey is registered
                         ' until the next start.
