@@ -184,7 +184,7 @@ Public Class メイン窓
             Dim 範囲選択パネルフォーム As New 範囲選択パネル(フルスクリーンモードです)
             Me.ActiveControl = Nothing
             範囲選択パネルフォーム.ShowDialog()
-            プラ二重起動防止スキャン中です = False
+            範囲選択パネルフォーム.Dispose()
             Call 画面更新()
             L説明.Text = "最小化でタスクトレイで使うのがオススメです♪"
         Catch ex As Exception
@@ -192,6 +192,8 @@ Public Class メイン窓
             "連続使用の際にたまに起きるエラーが改善できていません。" & Chr(13) & Chr(10) &
                    "繰り返し失敗する場合はアプリを再起動してください。"
                )
+        Finally
+            プラ二重起動防止スキャン中です = False
         End Try
     End Sub
 
@@ -311,7 +313,7 @@ Public Class メイン窓
     End Sub
 
     Protected Overrides Sub WndProc(ByRef m As Message)
-        If プラ二重起動防止スキャン中です Then Return
+        If プラ二重起動防止スキャン中です AndAlso m.Msg = &H312 Then Return
         If m.Msg = &H312 Then My.Settings.タイマー時間 = 0
         ' &H312 is WM_HOTKEY, and its LParam holds the modifiers and key. The hotkey objects are
         ' read only for this message, which arrives only after the keys are registered.
@@ -404,11 +406,13 @@ Public Class メイン窓
             My.Settings.判定ショートカット使う = False
             My.Settings.Save()
             Me.Close()
+            Return
         End Try
         If モジュ強制終了します Then
             My.Settings.判定ショートカット使う = False
             My.Settings.Save()
             Me.Close()
+            Return
         End If
         If My.Settings.初期画面表示しない = False Then
             ' The main window stays hidden while the intro window is open.
