@@ -19,13 +19,20 @@ Public Class 印刷クラス
         End If
     End Sub
     ''' <summary>
-    ''' The PDF flag holds only for this call; it skips the print dialog and writes to ファイルパス.
+    ''' The PDF flag, the PDF printer and print-to-file hold only for this call; it skips the print
+    ''' dialog and writes to ファイルパス.
     ''' </summary>
     Public Sub PDFで印刷(ByVal 引画像 As Image, ByVal ファイルパス As String, ByVal 引縦横指定 As Integer)
+        Dim 元のプリンタ As String = モジュ_PD.PrinterSettings.PrinterName
         プラPDFパス = ファイルパス
         プラPDF印刷です = True
-        ノーマル写真印刷(引画像, 引縦横指定)
-        プラPDF印刷です = False
+        Try
+            ノーマル写真印刷(引画像, 引縦横指定)
+        Finally
+            プラPDF印刷です = False
+            モジュ_PD.PrinterSettings.PrintToFile = False
+            モジュ_PD.PrinterSettings.PrinterName = 元のプリンタ
+        End Try
 
     End Sub
     Public Sub ノーマル写真印刷(ByVal 引画像 As Image, ByVal 引縦横指定 As Integer)

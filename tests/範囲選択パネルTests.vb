@@ -100,14 +100,15 @@ Public Class 範囲選択パネルTests
     End Sub
 
     <Fact>
-    Sub PDF保存_PDFプリンタが今日のフォルダに書き_表示画像は残る()
+    Sub PDF保存_PDFプリンタが今日のフォルダに書き_表示画像と次の印刷のプリンタは残る()
         Using 画面 = 開いた画面()
             Dim 前 = 今日のファイル()
+            モジュ_PD.PrinterSettings.PrinterName = "PDF"
             Assert.Throws(Of Win32Exception)(Sub() 画面.Button8.PerformClick())
             Dim 新 = 今日のファイル().Except(前).Single()
             Assert.Matches("^画面スキャン\d{3}_\d{14}\.pdf$", IO.Path.GetFileName(新))
             Assert.True(New IO.FileInfo(新).Length > 0)
-            Assert.Equal("Microsoft Print to PDF", モジュ_PD.PrinterSettings.PrinterName)
+            Assert.Equal(("PDF", False), (モジュ_PD.PrinterSettings.PrinterName, モジュ_PD.PrinterSettings.PrintToFile))
             Assert.Equal(New Size(200, 100), モジュ今表示モニターpx画像.Size)
         End Using
     End Sub
