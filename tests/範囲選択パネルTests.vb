@@ -40,6 +40,11 @@ Public Class 範囲選択パネルTests
             Assert.Equal(150, オリジナル.Default.モニタリスト(0).表示倍率)
             Dim 枠 = Screen.PrimaryScreen.Bounds
             Assert.Equal(New Size(枠.Width * 3 \ 2, 枠.Height * 3 \ 2), モジュ今表示モニターpx画像.Size)
+
+            My.Settings.判定モノクロです = True
+            画面.B画面3.PerformClick()
+            Dim 灰 = CType(モジュ今表示モニターpx画像, Bitmap).GetPixel(15, 3)
+            Assert.True(灰.R = 灰.G AndAlso 灰.G = 灰.B)
         End Using
     End Sub
 
