@@ -1263,7 +1263,7 @@ Public Class 範囲選択パネル
         If e.Delta > 0 Then
             画像表示全体()
         Else
-            If (e.Delta = 1) Then
+            If (e.Delta < 0) Then
                 コマンド表示範囲を広げる()
             ElseIf (e.Delta = 1) Then
                 コマンド表示範囲を広げる()

@@ -49,7 +49,7 @@ Public Class 範囲選択パネルTests
     End Sub
 
     <Fact>
-    Sub 範囲選択_メニューから拡大し_小さなドラッグで戻り_ホイールで全体()
+    Sub 範囲選択_メニューから拡大し_小さなドラッグで戻り_ホイールで広げて全体()
         Using 画面 = 開いた画面()
             Dim m = 倍率(画面)
             ドラッグ(画面, CInt(20 * m), CInt(10 * m), CInt(80 * m), CInt(40 * m))
@@ -57,6 +57,8 @@ Public Class 範囲選択パネルTests
             画面.T範囲拡大.PerformClick()
             Assert.Equal(New Size(60, 30), モジュ今表示モニターpx画像.Size)
             Assert.Equal(Color.FromArgb(255, 200, 100, 100), CType(モジュ今表示モニターpx画像, Bitmap).GetPixel(0, 0))
+            内部(画面, "PIC1_MouseWheel", 画面.PIC1, New MouseEventArgs(MouseButtons.None, 0, 0, 0, -120))
+            Assert.Equal(New Size(180, 100), モジュ今表示モニターpx画像.Size)
 
             ドラッグ(画面, 30, 30, 31, 31)
             Assert.Equal(1.0, 倍率(画面))
