@@ -13,13 +13,13 @@ Partial Module 共通モジュール
             If 最左左 > 枠.画面レクトWIN座標倍率無視.Left Then
                 最左左 = 枠.画面レクトWIN座標倍率無視.Left
             End If
-            If 最右右 < 枠.画面レクトWIN座標倍率無視.Right Then
+            If 最右右 < 枠.画面レクトWIN座標倍率反映.Right Then
                 最右右 = 枠.画面レクトWIN座標倍率反映.Right
             End If
             If 最上上 > 枠.画面レクトWIN座標倍率無視.Top Then
                 最上上 = 枠.画面レクトWIN座標倍率無視.Top
             End If
-            If 最下下 < 枠.画面レクトWIN座標倍率無視.Bottom Then
+            If 最下下 < 枠.画面レクトWIN座標倍率反映.Bottom Then
                 最下下 = 枠.画面レクトWIN座標倍率反映.Bottom
             End If
         Next
@@ -65,13 +65,13 @@ Partial Module 共通モジュール
             If 最左左 > 枠.画面レクトWIN座標倍率無視.Left Then
                 最左左 = 枠.画面レクトWIN座標倍率無視.Left
             End If
-            If 最右右 < 枠.画面レクトWIN座標倍率無視.Right Then
+            If 最右右 < 枠.画面レクトWIN座標倍率反映.Right Then
                 最右右 = 枠.画面レクトWIN座標倍率反映.Right
             End If
             If 最上上 > 枠.画面レクトWIN座標倍率無視.Top Then
                 最上上 = 枠.画面レクトWIN座標倍率無視.Top
             End If
-            If 最下下 < 枠.画面レクトWIN座標倍率無視.Bottom Then
+            If 最下下 < 枠.画面レクトWIN座標倍率反映.Bottom Then
                 最下下 = 枠.画面レクトWIN座標倍率反映.Bottom
             End If
         Next
@@ -132,8 +132,7 @@ Partial Module 共通モジュール
             If 新操作リスト.Count <> オリジナル.Default.モニタリスト.Count Then
                 Fが図変更アリ = True
             Else
-                ' Only name, primary flag, width, X and Y are compared; a difference only in
-                ' height keeps the stored list unchanged.
+                ' Name, primary flag, width, height, X and Y are compared.
                 For iX As Integer = 0 To 新操作リスト.Count - 1
                     Dim 新 As モニタクラス = 新操作リスト(iX)
                     Dim 旧 As モニタクラス = オリジナル.Default.モニタリスト(iX)
@@ -144,6 +143,9 @@ Partial Module 共通モジュール
                         Fが図変更アリ = True
                     End If
                     If 新.画面レクトWIN座標倍率無視.Width <> 旧.画面レクトWIN座標倍率無視.Width Then
+                        Fが図変更アリ = True
+                    End If
+                    If 新.画面レクトWIN座標倍率無視.Height <> 旧.画面レクトWIN座標倍率無視.Height Then
                         Fが図変更アリ = True
                     End If
                     If 新.画面レクトWIN座標倍率無視.X <> 旧.画面レクトWIN座標倍率無視.X Then

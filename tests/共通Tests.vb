@@ -44,6 +44,12 @@ Public Class 共通Tests
         Assert.Equal(反映, モジュ全画面レクト_原点座標_倍率反映)
         Assert.Equal(画面, モジュ全画面レクト_WIN座標_倍率無視)
         Assert.Equal(画面, モジュ全画面レクト_原点座標_倍率無視)
+
+        Dim 右 As New モニタクラス With {.画面レクトWIN座標倍率無視 = New Rectangle(1000, 0, 900, 800)}
+        Dim 左 As New モニタクラス With {.画面レクトWIN座標倍率無視 = New Rectangle(0, 0, 1000, 800), .表示倍率 = 200}
+        オリジナル.Default.モニタリスト = New List(Of モニタクラス) From {右, 左}
+        Assert.Equal(New Rectangle(0, 0, 2000, 1600), 更新処理_画面範囲レクト_全モニタ_WIN座標_倍率反映())
+        Assert.Equal(New Rectangle(0, 0, 2000, 1600), 更新処理_画面範囲レクト_全モニタ_原点座標_倍率反映())
     End Sub
 
     <Fact>
