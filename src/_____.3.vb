@@ -366,23 +366,24 @@ Public Class 設定パネル
     End Sub
 
     Public Sub 呼出コマンド_モニター指定ダイアログ()
-        Dim frm6 As New モニター選択ダイアログ
+        Using frm6 As New モニター選択ダイアログ
 
-        If frm6.ShowDialog() = DialogResult.OK Then
+            If frm6.ShowDialog() = DialogResult.OK Then
 
 
-            If frm6.呼出ID = -1 Then Exit Sub
+                If frm6.呼出ID = -1 Then Exit Sub
 
-            Dim i As Integer = frm6.呼出ID
-            オリジナル.Default.モニタリスト(i).表示倍率 = frm6.指定倍率
-            オリジナル.Default.Save()
+                Dim i As Integer = frm6.呼出ID
+                オリジナル.Default.モニタリスト(i).表示倍率 = frm6.指定倍率
+                オリジナル.Default.Save()
 
-            共通モジュール.共通コマンドモニタリスト更新()
-            MsgBox("指定の表示倍率で再表示します。" & vbCrLf & "問題なければそのまま画面を閉じてください")
+                共通モジュール.共通コマンドモニタリスト更新()
+                MsgBox("指定の表示倍率で再表示します。" & vbCrLf & "問題なければそのまま画面を閉じてください")
 
-            呼出コマンド_モニター指定ダイアログ()
+                呼出コマンド_モニター指定ダイアログ()
 
-        End If
+            End If
+        End Using
     End Sub
 
     Public Sub コマンド処理後の動作設定(番号 As Integer)
