@@ -623,11 +623,11 @@ Public Class 範囲選択パネル
 
         Else
             プラ_ePos = e
-            g = PIC1.CreateGraphics()
 
             PIC1.Refresh()
 
             If IsNothing(プラ_sPos) Then Exit Sub
+            g = PIC1.CreateGraphics()
 
             If プラ指定サイズモードです Then
                 If e.Button = Windows.Forms.MouseButtons.Left Then
@@ -668,8 +668,8 @@ Public Class 範囲選択パネル
         If e.Button = Windows.Forms.MouseButtons.Left Then
             PIC1.Refresh()
 
-            Dim g As Graphics = PIC1.CreateGraphics()
             If IsNothing(プラ_sPos) Then Exit Sub
+            Dim g As Graphics = PIC1.CreateGraphics()
 
             If プラ指定サイズモードです Then
                 g.DrawRectangle(モジュBPen, プラ_ePos.X, プラ_ePos.Y, プラ描画幅, プラ描画高)
