@@ -786,7 +786,8 @@ Public Class 範囲選択パネル
         Try
             印刷オブジェクト.ノーマル写真印刷(My_元小, プラ縦横指定)
         Catch ex As Exception
-
+            MsgBox("印刷できませんでした。" & Chr(13) & Chr(10) & ex.Message)
+            Exit Sub
         End Try
         終わっていいですか("選択範囲を印刷しました")
 
@@ -1008,7 +1009,8 @@ Public Class 範囲選択パネル
         Try
             印刷オブジェクト.ノーマル写真印刷(モジュ今表示モニターpx画像, プラ縦横指定)
         Catch ex As Exception
-
+            MsgBox("印刷できませんでした。" & Chr(13) & Chr(10) & ex.Message)
+            Exit Sub
         End Try
         終わっていいですか("表示画面を印刷しました")
 
