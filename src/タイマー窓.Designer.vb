@@ -27,7 +27,7 @@ Partial Class タイマー窓
         Me.Label2 = New System.Windows.Forms.Label()
         Me.L残時間 = New System.Windows.Forms.Label()
         Me.Label4 = New System.Windows.Forms.Label()
-        Me.Button1 = New System.Windows.Forms.Button()
+        Me.Bキャンセル = New System.Windows.Forms.Button()
         Me.Timer1 = New System.Windows.Forms.Timer(Me.components)
         Me.SuspendLayout()
         '
@@ -83,18 +83,18 @@ Partial Class タイマー窓
         Me.Label4.Text = "秒"
         Me.Label4.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
-        'Button1
+        'Bキャンセル
         '
-        Me.Button1.BackColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer))
-        Me.Button1.Dock = System.Windows.Forms.DockStyle.Bottom
-        Me.Button1.FlatStyle = System.Windows.Forms.FlatStyle.Popup
-        Me.Button1.ForeColor = System.Drawing.Color.White
-        Me.Button1.Location = New System.Drawing.Point(0, 59)
-        Me.Button1.Name = "Button1"
-        Me.Button1.Size = New System.Drawing.Size(157, 26)
-        Me.Button1.TabIndex = 4
-        Me.Button1.Text = "キャンセル"
-        Me.Button1.UseVisualStyleBackColor = False
+        Me.Bキャンセル.BackColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.Bキャンセル.Dock = System.Windows.Forms.DockStyle.Bottom
+        Me.Bキャンセル.FlatStyle = System.Windows.Forms.FlatStyle.Popup
+        Me.Bキャンセル.ForeColor = System.Drawing.Color.White
+        Me.Bキャンセル.Location = New System.Drawing.Point(0, 59)
+        Me.Bキャンセル.Name = "Bキャンセル"
+        Me.Bキャンセル.Size = New System.Drawing.Size(157, 26)
+        Me.Bキャンセル.TabIndex = 4
+        Me.Bキャンセル.Text = "キャンセル"
+        Me.Bキャンセル.UseVisualStyleBackColor = False
         '
         'Timer1
         '
@@ -109,7 +109,7 @@ Partial Class タイマー窓
         Me.Controls.Add(Me.Label4)
         Me.Controls.Add(Me.Label2)
         Me.Controls.Add(Me.Label1)
-        Me.Controls.Add(Me.Button1)
+        Me.Controls.Add(Me.Bキャンセル)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedToolWindow
         Me.Name = "タイマー窓"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
@@ -121,6 +121,6 @@ Partial Class タイマー窓
     Friend WithEvents Label2 As Label
     Friend WithEvents L残時間 As Label
     Friend WithEvents Label4 As Label
-    Friend WithEvents Button1 As Button
+    Friend WithEvents Bキャンセル As Button
     Friend WithEvents Timer1 As Timer
 End Class

@@ -21,7 +21,7 @@ Public Class タイマー窓
 
     End Sub
 
-    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
+    Private Sub Bキャンセル_Click(sender As Object, e As EventArgs) Handles Bキャンセル.Click
         キャンセルです = True
         Me.Close()
     End Sub

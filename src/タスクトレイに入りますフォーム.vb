@@ -21,7 +21,7 @@ Public Class タスクトレイに入りますフォーム
         Me.Close()
     End Sub
 
-    Private Sub Label2_Click(sender As Object, e As EventArgs) Handles Lコメント.Click
+    Private Sub Lコメント_Click(sender As Object, e As EventArgs) Handles Lコメント.Click
         Me.Close()
     End Sub
 

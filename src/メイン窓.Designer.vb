@@ -27,7 +27,7 @@ Partial Class メイン窓
         Me.TSメイン = New System.Windows.Forms.ToolStrip()
         Me.TB01タイマー = New System.Windows.Forms.ToolStripButton()
         Me.ToolStripSeparator5 = New System.Windows.Forms.ToolStripSeparator()
-        Me.ToolStripButton1 = New System.Windows.Forms.ToolStripButton()
+        Me.TB説明書 = New System.Windows.Forms.ToolStripButton()
         Me.L説明 = New System.Windows.Forms.Label()
         Me.NotifyIcon1 = New System.Windows.Forms.NotifyIcon(Me.components)
         Me.CMSメイン = New System.Windows.Forms.ContextMenuStrip(Me.components)
@@ -49,7 +49,7 @@ Partial Class メイン窓
         Me.設定ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripSeparator1 = New System.Windows.Forms.ToolStripSeparator()
         Me.終了ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripButton2 = New System.Windows.Forms.ToolStripButton()
+        Me.TBタスクトレイ = New System.Windows.Forms.ToolStripButton()
         Me.TSメイン.SuspendLayout()
         Me.CMSメイン.SuspendLayout()
         Me.SuspendLayout()
@@ -57,7 +57,7 @@ Partial Class メイン窓
         'TSメイン
         '
         Me.TSメイン.ImageScalingSize = New System.Drawing.Size(20, 20)
-        Me.TSメイン.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.TB01タイマー, Me.ToolStripSeparator5, Me.ToolStripButton1, Me.ToolStripButton2})
+        Me.TSメイン.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.TB01タイマー, Me.ToolStripSeparator5, Me.TB説明書, Me.TBタスクトレイ})
         Me.TSメイン.Location = New System.Drawing.Point(0, 36)
         Me.TSメイン.Name = "TSメイン"
         Me.TSメイン.ShowItemToolTips = False
@@ -81,18 +81,18 @@ Partial Class メイン窓
         Me.ToolStripSeparator5.Name = "ToolStripSeparator5"
         Me.ToolStripSeparator5.Size = New System.Drawing.Size(6, 54)
         '
-        'ToolStripButton1
+        'TB説明書
         '
-        Me.ToolStripButton1.Alignment = System.Windows.Forms.ToolStripItemAlignment.Right
-        Me.ToolStripButton1.Image = Global.GAMEPURI.My.Resources.Resources.はじめてガイド
-        Me.ToolStripButton1.ImageAlign = System.Drawing.ContentAlignment.BottomCenter
-        Me.ToolStripButton1.ImageScaling = System.Windows.Forms.ToolStripItemImageScaling.None
-        Me.ToolStripButton1.ImageTransparentColor = System.Drawing.Color.Magenta
-        Me.ToolStripButton1.Name = "ToolStripButton1"
-        Me.ToolStripButton1.Size = New System.Drawing.Size(47, 51)
-        Me.ToolStripButton1.Text = "説明書"
-        Me.ToolStripButton1.TextAlign = System.Drawing.ContentAlignment.BottomCenter
-        Me.ToolStripButton1.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
+        Me.TB説明書.Alignment = System.Windows.Forms.ToolStripItemAlignment.Right
+        Me.TB説明書.Image = Global.GAMEPURI.My.Resources.Resources.はじめてガイド
+        Me.TB説明書.ImageAlign = System.Drawing.ContentAlignment.BottomCenter
+        Me.TB説明書.ImageScaling = System.Windows.Forms.ToolStripItemImageScaling.None
+        Me.TB説明書.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.TB説明書.Name = "TB説明書"
+        Me.TB説明書.Size = New System.Drawing.Size(47, 51)
+        Me.TB説明書.Text = "説明書"
+        Me.TB説明書.TextAlign = System.Drawing.ContentAlignment.BottomCenter
+        Me.TB説明書.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
         '
         'L説明
         '
@@ -239,18 +239,18 @@ Partial Class メイン窓
         Me.終了ToolStripMenuItem.Size = New System.Drawing.Size(294, 38)
         Me.終了ToolStripMenuItem.Text = "終了"
         '
-        'ToolStripButton2
+        'TBタスクトレイ
         '
-        Me.ToolStripButton2.Alignment = System.Windows.Forms.ToolStripItemAlignment.Right
-        Me.ToolStripButton2.Image = Global.GAMEPURI.My.Resources.Resources._2012タイトルボタン最小化
-        Me.ToolStripButton2.ImageAlign = System.Drawing.ContentAlignment.BottomCenter
-        Me.ToolStripButton2.ImageScaling = System.Windows.Forms.ToolStripItemImageScaling.None
-        Me.ToolStripButton2.ImageTransparentColor = System.Drawing.Color.Magenta
-        Me.ToolStripButton2.Name = "ToolStripButton2"
-        Me.ToolStripButton2.Size = New System.Drawing.Size(94, 51)
-        Me.ToolStripButton2.Text = "タスクトレイに入る"
-        Me.ToolStripButton2.TextAlign = System.Drawing.ContentAlignment.BottomCenter
-        Me.ToolStripButton2.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
+        Me.TBタスクトレイ.Alignment = System.Windows.Forms.ToolStripItemAlignment.Right
+        Me.TBタスクトレイ.Image = Global.GAMEPURI.My.Resources.Resources._2012タイトルボタン最小化
+        Me.TBタスクトレイ.ImageAlign = System.Drawing.ContentAlignment.BottomCenter
+        Me.TBタスクトレイ.ImageScaling = System.Windows.Forms.ToolStripItemImageScaling.None
+        Me.TBタスクトレイ.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.TBタスクトレイ.Name = "TBタスクトレイ"
+        Me.TBタスクトレイ.Size = New System.Drawing.Size(94, 51)
+        Me.TBタスクトレイ.Text = "タスクトレイに入る"
+        Me.TBタスクトレイ.TextAlign = System.Drawing.ContentAlignment.BottomCenter
+        Me.TBタスクトレイ.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
         '
         'メイン窓
         '
@@ -296,10 +296,10 @@ Partial Class メイン窓
     Friend WithEvents CMSタイマー15 As ToolStripMenuItem
     Friend WithEvents CMSタイマー20 As ToolStripMenuItem
     Friend WithEvents CMSタイマー30 As ToolStripMenuItem
-    Friend WithEvents ToolStripButton1 As ToolStripButton
+    Friend WithEvents TB説明書 As ToolStripButton
     Friend WithEvents TBスタートフルスクリーン As ToolStripMenuItem
     Friend WithEvents TB01タイマー As ToolStripButton
     Friend WithEvents ToolStripSeparator1 As ToolStripSeparator
     Friend WithEvents 終了ToolStripMenuItem As ToolStripMenuItem
-    Friend WithEvents ToolStripButton2 As ToolStripButton
+    Friend WithEvents TBタスクトレイ As ToolStripButton
 End Class

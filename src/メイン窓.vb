@@ -53,7 +53,7 @@ Public Class メイン窓
         画面更新()
     End Sub
 
-    Private Sub Form1_KeyDown(sender As Object, e As KeyEventArgs) Handles MyBase.KeyDown
+    Private Sub メイン窓_KeyDown(sender As Object, e As KeyEventArgs) Handles MyBase.KeyDown
 
     End Sub
 
@@ -140,7 +140,7 @@ Public Class メイン窓
         My.Settings.タイマー時間 = 0
     End Sub
 
-    Private Sub タイマースタートToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles TBスタート今すぐ.Click
+    Private Sub TBスタート今すぐ_Click(sender As Object, e As EventArgs) Handles TBスタート今すぐ.Click
         Me.CMSメイン.Close()
         My.Settings.タイマー時間 = 0
         コマンドタイマースタート(False)
@@ -437,11 +437,11 @@ Public Class メイン窓
         Me.WindowState = FormWindowState.Normal
     End Sub
 
-    Private Sub 秒後T0oolStripMenuItem_Click(sender As Object, e As EventArgs) Handles CMSタイマー0.Click
+    Private Sub タイマー0_Click(sender As Object, e As EventArgs) Handles CMSタイマー0.Click
         タイマースタート(0)
     End Sub
 
-    Private Sub 秒後ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles CMSタイマー1.Click
+    Private Sub タイマー1_Click(sender As Object, e As EventArgs) Handles CMSタイマー1.Click
         タイマースタート(1)
     End Sub
 
@@ -477,12 +477,12 @@ Public Class メイン窓
         Me.呼出コマンド設定パネル()
     End Sub
 
-    Private Sub ToolStripButton1_Click_1(sender As Object, e As EventArgs) Handles ToolStripButton1.Click
+    Private Sub TB説明書_Click(sender As Object, e As EventArgs) Handles TB説明書.Click
         Dim URIdocument As String = "http://manual.example/GAMEPURI.pdf"
         System.Diagnostics.Process.Start(URIdocument)
     End Sub
 
-    Private Sub フルスクリーンスキャンToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles TBスタートフルスクリーン.Click
+    Private Sub TBスタートフルスクリーン_Click(sender As Object, e As EventArgs) Handles TBスタートフルスクリーン.Click
         Me.CMSメイン.Close()
         My.Settings.タイマー時間 = 0
         コマンドいますぐスキャン(0)
@@ -533,7 +533,7 @@ Public Class メイン窓
         Me.Close()
     End Sub
 
-    Private Sub ToolStripButton2_Click(sender As Object, e As EventArgs) Handles ToolStripButton2.Click
+    Private Sub TBタスクトレイ_Click(sender As Object, e As EventArgs) Handles TBタスクトレイ.Click
         コマンド最小化()
     End Sub
     Public Sub コマンド最小化()

@@ -28,8 +28,8 @@ Partial Class 切抜サイズフォーム
         Me.N高 = New System.Windows.Forms.NumericUpDown()
         Me.Label3 = New System.Windows.Forms.Label()
         Me.Label4 = New System.Windows.Forms.Label()
-        Me.Button1 = New System.Windows.Forms.Button()
-        Me.Button2 = New System.Windows.Forms.Button()
+        Me.BOK = New System.Windows.Forms.Button()
+        Me.Bキャンセル = New System.Windows.Forms.Button()
         CType(Me.N幅, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.N高, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
@@ -91,23 +91,23 @@ Partial Class 切抜サイズフォーム
         Me.Label4.TabIndex = 5
         Me.Label4.Text = "高さ（ピクセル）"
         '
-        'Button1
+        'BOK
         '
-        Me.Button1.Location = New System.Drawing.Point(16, 189)
-        Me.Button1.Name = "Button1"
-        Me.Button1.Size = New System.Drawing.Size(98, 31)
-        Me.Button1.TabIndex = 6
-        Me.Button1.Text = "OK"
-        Me.Button1.UseVisualStyleBackColor = True
+        Me.BOK.Location = New System.Drawing.Point(16, 189)
+        Me.BOK.Name = "BOK"
+        Me.BOK.Size = New System.Drawing.Size(98, 31)
+        Me.BOK.TabIndex = 6
+        Me.BOK.Text = "OK"
+        Me.BOK.UseVisualStyleBackColor = True
         '
-        'Button2
+        'Bキャンセル
         '
-        Me.Button2.Location = New System.Drawing.Point(132, 188)
-        Me.Button2.Name = "Button2"
-        Me.Button2.Size = New System.Drawing.Size(98, 31)
-        Me.Button2.TabIndex = 7
-        Me.Button2.Text = "キャンセル"
-        Me.Button2.UseVisualStyleBackColor = True
+        Me.Bキャンセル.Location = New System.Drawing.Point(132, 188)
+        Me.Bキャンセル.Name = "Bキャンセル"
+        Me.Bキャンセル.Size = New System.Drawing.Size(98, 31)
+        Me.Bキャンセル.TabIndex = 7
+        Me.Bキャンセル.Text = "キャンセル"
+        Me.Bキャンセル.UseVisualStyleBackColor = True
         '
         '切抜サイズフォーム
         '
@@ -115,8 +115,8 @@ Partial Class 切抜サイズフォーム
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(242, 231)
         Me.ControlBox = False
-        Me.Controls.Add(Me.Button2)
-        Me.Controls.Add(Me.Button1)
+        Me.Controls.Add(Me.Bキャンセル)
+        Me.Controls.Add(Me.BOK)
         Me.Controls.Add(Me.Label4)
         Me.Controls.Add(Me.Label3)
         Me.Controls.Add(Me.N高)
@@ -141,6 +141,6 @@ Partial Class 切抜サイズフォーム
     Friend WithEvents N高 As NumericUpDown
     Friend WithEvents Label3 As Label
     Friend WithEvents Label4 As Label
-    Friend WithEvents Button1 As Button
-    Friend WithEvents Button2 As Button
+    Friend WithEvents BOK As Button
+    Friend WithEvents Bキャンセル As Button
 End Class

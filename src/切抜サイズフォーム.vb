@@ -24,7 +24,7 @@ Public Class 切抜サイズフォーム
     Public 決定幅 As Integer = -1
 
 
-    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
+    Private Sub BOK_Click(sender As Object, e As EventArgs) Handles BOK.Click
         OKです = True
         決定高 = CInt(Me.N高.Value)
         決定幅 = CInt(Me.N幅.Value)
@@ -32,7 +32,7 @@ Public Class 切抜サイズフォーム
         Me.Close()
     End Sub
 
-    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
+    Private Sub Bキャンセル_Click(sender As Object, e As EventArgs) Handles Bキャンセル.Click
         Me.Close()
     End Sub
 End Class

@@ -23,7 +23,7 @@ Partial Class 初期窓
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.Label1 = New System.Windows.Forms.Label()
-        Me.Button1 = New System.Windows.Forms.Button()
+        Me.Bはじめる = New System.Windows.Forms.Button()
         Me.Label2 = New System.Windows.Forms.Label()
         Me.SuspendLayout()
         '
@@ -41,19 +41,19 @@ Partial Class 初期窓
         Me.Label1.Text = "パソコンの画面をそのまま" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "印刷・保存・コピーするソフトです"
         Me.Label1.TextAlign = System.Drawing.ContentAlignment.BottomCenter
         '
-        'Button1
+        'Bはじめる
         '
-        Me.Button1.BackColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer))
-        Me.Button1.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Center
-        Me.Button1.Font = New System.Drawing.Font("メイリオ", 14.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.Button1.ForeColor = System.Drawing.Color.White
-        Me.Button1.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
-        Me.Button1.Location = New System.Drawing.Point(12, 301)
-        Me.Button1.Name = "Button1"
-        Me.Button1.Size = New System.Drawing.Size(618, 107)
-        Me.Button1.TabIndex = 1
-        Me.Button1.Text = "はじめる"
-        Me.Button1.UseVisualStyleBackColor = False
+        Me.Bはじめる.BackColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.Bはじめる.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Center
+        Me.Bはじめる.Font = New System.Drawing.Font("メイリオ", 14.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.Bはじめる.ForeColor = System.Drawing.Color.White
+        Me.Bはじめる.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.Bはじめる.Location = New System.Drawing.Point(12, 301)
+        Me.Bはじめる.Name = "Bはじめる"
+        Me.Bはじめる.Size = New System.Drawing.Size(618, 107)
+        Me.Bはじめる.TabIndex = 1
+        Me.Bはじめる.Text = "はじめる"
+        Me.Bはじめる.UseVisualStyleBackColor = False
         '
         'Label2
         '
@@ -77,7 +77,7 @@ Partial Class 初期窓
         Me.ClientSize = New System.Drawing.Size(642, 420)
         Me.ControlBox = False
         Me.Controls.Add(Me.Label2)
-        Me.Controls.Add(Me.Button1)
+        Me.Controls.Add(Me.Bはじめる)
         Me.Controls.Add(Me.Label1)
         Me.MaximizeBox = False
         Me.Name = "初期窓"
@@ -89,6 +89,6 @@ Partial Class 初期窓
 
     End Sub
     Friend WithEvents Label1 As Label
-    Friend WithEvents Button1 As Button
+    Friend WithEvents Bはじめる As Button
     Friend WithEvents Label2 As Label
 End Class

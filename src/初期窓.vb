@@ -1,5 +1,5 @@
 Public Class 初期窓
-    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
+    Private Sub Bはじめる_Click(sender As Object, e As EventArgs) Handles Bはじめる.Click
         ' Save persists the flag immediately rather than only at exit.
         My.Settings.初期画面表示しない = True
         My.Settings.Save()

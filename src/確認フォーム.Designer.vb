@@ -23,8 +23,8 @@ Partial Class 確認フォーム
     <System.Diagnostics.DebuggerStepThrough()>
     Private Sub InitializeComponent()
         Me.Label1 = New System.Windows.Forms.Label()
-        Me.Button1 = New System.Windows.Forms.Button()
-        Me.Button2 = New System.Windows.Forms.Button()
+        Me.Bはい = New System.Windows.Forms.Button()
+        Me.Bいいえ = New System.Windows.Forms.Button()
         Me.Ch今後 = New System.Windows.Forms.CheckBox()
         Me.SuspendLayout()
         '
@@ -39,23 +39,23 @@ Partial Class 確認フォーム
         Me.Label1.TabIndex = 0
         Me.Label1.Text = "スキャン画面を閉じても" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "よろしいですか？"
         '
-        'Button1
+        'Bはい
         '
-        Me.Button1.Location = New System.Drawing.Point(21, 116)
-        Me.Button1.Name = "Button1"
-        Me.Button1.Size = New System.Drawing.Size(115, 35)
-        Me.Button1.TabIndex = 1
-        Me.Button1.Text = "はい"
-        Me.Button1.UseVisualStyleBackColor = True
+        Me.Bはい.Location = New System.Drawing.Point(21, 116)
+        Me.Bはい.Name = "Bはい"
+        Me.Bはい.Size = New System.Drawing.Size(115, 35)
+        Me.Bはい.TabIndex = 1
+        Me.Bはい.Text = "はい"
+        Me.Bはい.UseVisualStyleBackColor = True
         '
-        'Button2
+        'Bいいえ
         '
-        Me.Button2.Location = New System.Drawing.Point(142, 116)
-        Me.Button2.Name = "Button2"
-        Me.Button2.Size = New System.Drawing.Size(115, 35)
-        Me.Button2.TabIndex = 2
-        Me.Button2.Text = "いいえ"
-        Me.Button2.UseVisualStyleBackColor = True
+        Me.Bいいえ.Location = New System.Drawing.Point(142, 116)
+        Me.Bいいえ.Name = "Bいいえ"
+        Me.Bいいえ.Size = New System.Drawing.Size(115, 35)
+        Me.Bいいえ.TabIndex = 2
+        Me.Bいいえ.Text = "いいえ"
+        Me.Bいいえ.UseVisualStyleBackColor = True
         '
         'Ch今後
         '
@@ -74,8 +74,8 @@ Partial Class 確認フォーム
         Me.ClientSize = New System.Drawing.Size(273, 160)
         Me.ControlBox = False
         Me.Controls.Add(Me.Ch今後)
-        Me.Controls.Add(Me.Button2)
-        Me.Controls.Add(Me.Button1)
+        Me.Controls.Add(Me.Bいいえ)
+        Me.Controls.Add(Me.Bはい)
         Me.Controls.Add(Me.Label1)
         Me.Name = "確認フォーム"
         Me.Text = "確認"
@@ -85,7 +85,7 @@ Partial Class 確認フォーム
     End Sub
 
     Friend WithEvents Label1 As Label
-    Friend WithEvents Button1 As Button
-    Friend WithEvents Button2 As Button
+    Friend WithEvents Bはい As Button
+    Friend WithEvents Bいいえ As Button
     Friend WithEvents Ch今後 As CheckBox
 End Class

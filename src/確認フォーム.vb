@@ -2,7 +2,7 @@
 ''' Asks before closing the scan screen; Ch今後 offers to stop asking.
 ''' </summary>
 Friend Class 確認フォーム
-    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
+    Private Sub Bはい_Click(sender As Object, e As EventArgs) Handles Bはい.Click
         If Ch今後.Checked Then
             My.Settings.閉じる確認をする = False
             My.Settings.Save()
@@ -10,7 +10,7 @@ Friend Class 確認フォーム
         Me.DialogResult = DialogResult.Yes
     End Sub
 
-    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
+    Private Sub Bいいえ_Click(sender As Object, e As EventArgs) Handles Bいいえ.Click
         Me.DialogResult = DialogResult.No
     End Sub
 End Class

@@ -29,15 +29,15 @@ Partial Class 範囲選択パネル
         Me.ToolStripSeparator8 = New System.Windows.Forms.ToolStripSeparator()
         Me.選択範囲をクリップボードにコピーToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.選択範囲をファイル保存ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.選択範囲画像ファイル保存ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.選択範囲で決定ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.選択範囲をPDF保存ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.選択範囲を印刷ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripSeparator9 = New System.Windows.Forms.ToolStripSeparator()
         Me.保存して落書きToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripSeparator1 = New System.Windows.Forms.ToolStripSeparator()
         Me.Bサイズ終了 = New System.Windows.Forms.ToolStripMenuItem()
         Me.Bサイズ変更 = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripSeparator7 = New System.Windows.Forms.ToolStripSeparator()
-        Me.ToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.閉じてやりなおしToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.PN1 = New System.Windows.Forms.Panel()
         Me.PIC1 = New System.Windows.Forms.PictureBox()
         Me.L説明 = New System.Windows.Forms.Label()
@@ -62,13 +62,13 @@ Partial Class 範囲選択パネル
         Me.B保存先2ドキュ = New System.Windows.Forms.RadioButton()
         Me.B保存先1デスク = New System.Windows.Forms.RadioButton()
         Me.B保存先0ダウン = New System.Windows.Forms.RadioButton()
-        Me.Button7 = New System.Windows.Forms.Button()
+        Me.B保存先を開く = New System.Windows.Forms.Button()
         Me.Panel4 = New System.Windows.Forms.Panel()
         Me.B落書き = New System.Windows.Forms.Button()
-        Me.Button8 = New System.Windows.Forms.Button()
-        Me.Button3 = New System.Windows.Forms.Button()
-        Me.Button2 = New System.Windows.Forms.Button()
-        Me.Button4 = New System.Windows.Forms.Button()
+        Me.B表示範囲PDF保存 = New System.Windows.Forms.Button()
+        Me.B表示範囲画像保存 = New System.Windows.Forms.Button()
+        Me.B表示範囲コピー = New System.Windows.Forms.Button()
+        Me.B表示範囲印刷 = New System.Windows.Forms.Button()
         Me.L右ボーダー左 = New System.Windows.Forms.Label()
         Me.L右ボーダー下 = New System.Windows.Forms.Label()
         Me.L右ボーダー右 = New System.Windows.Forms.Label()
@@ -133,7 +133,7 @@ Partial Class 範囲選択パネル
         'CMS範囲選択後
         '
         Me.CMS範囲選択後.ImageScalingSize = New System.Drawing.Size(20, 20)
-        Me.CMS範囲選択後.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.T範囲拡大, Me.ToolStripSeparator8, Me.選択範囲をクリップボードにコピーToolStripMenuItem, Me.選択範囲をファイル保存ToolStripMenuItem, Me.選択範囲画像ファイル保存ToolStripMenuItem, Me.選択範囲で決定ToolStripMenuItem, Me.ToolStripSeparator9, Me.保存して落書きToolStripMenuItem, Me.ToolStripSeparator1, Me.Bサイズ終了, Me.Bサイズ変更, Me.ToolStripSeparator7, Me.ToolStripMenuItem1})
+        Me.CMS範囲選択後.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.T範囲拡大, Me.ToolStripSeparator8, Me.選択範囲をクリップボードにコピーToolStripMenuItem, Me.選択範囲をファイル保存ToolStripMenuItem, Me.選択範囲をPDF保存ToolStripMenuItem, Me.選択範囲を印刷ToolStripMenuItem, Me.ToolStripSeparator9, Me.保存して落書きToolStripMenuItem, Me.ToolStripSeparator1, Me.Bサイズ終了, Me.Bサイズ変更, Me.ToolStripSeparator7, Me.閉じてやりなおしToolStripMenuItem})
         Me.CMS範囲選択後.Name = "CMS"
         Me.CMS範囲選択後.Size = New System.Drawing.Size(330, 388)
         '
@@ -165,21 +165,21 @@ Partial Class 範囲選択パネル
         Me.選択範囲をファイル保存ToolStripMenuItem.Size = New System.Drawing.Size(329, 40)
         Me.選択範囲をファイル保存ToolStripMenuItem.Text = "選択範囲　画像ファイル保存　(Ctrl + S)"
         '
-        '選択範囲画像ファイル保存ToolStripMenuItem
+        '選択範囲をPDF保存ToolStripMenuItem
         '
-        Me.選択範囲画像ファイル保存ToolStripMenuItem.Image = My.Resources.Resources.範囲PDF
-        Me.選択範囲画像ファイル保存ToolStripMenuItem.ImageScaling = System.Windows.Forms.ToolStripItemImageScaling.None
-        Me.選択範囲画像ファイル保存ToolStripMenuItem.Name = "選択範囲画像ファイル保存ToolStripMenuItem"
-        Me.選択範囲画像ファイル保存ToolStripMenuItem.Size = New System.Drawing.Size(329, 40)
-        Me.選択範囲画像ファイル保存ToolStripMenuItem.Text = "選択範囲　PDFファイル保存 　(Ctrl + F)"
+        Me.選択範囲をPDF保存ToolStripMenuItem.Image = My.Resources.Resources.範囲PDF
+        Me.選択範囲をPDF保存ToolStripMenuItem.ImageScaling = System.Windows.Forms.ToolStripItemImageScaling.None
+        Me.選択範囲をPDF保存ToolStripMenuItem.Name = "選択範囲をPDF保存ToolStripMenuItem"
+        Me.選択範囲をPDF保存ToolStripMenuItem.Size = New System.Drawing.Size(329, 40)
+        Me.選択範囲をPDF保存ToolStripMenuItem.Text = "選択範囲　PDFファイル保存 　(Ctrl + F)"
         '
-        '選択範囲で決定ToolStripMenuItem
+        '選択範囲を印刷ToolStripMenuItem
         '
-        Me.選択範囲で決定ToolStripMenuItem.Image = My.Resources.Resources.選択印刷
-        Me.選択範囲で決定ToolStripMenuItem.ImageScaling = System.Windows.Forms.ToolStripItemImageScaling.None
-        Me.選択範囲で決定ToolStripMenuItem.Name = "選択範囲で決定ToolStripMenuItem"
-        Me.選択範囲で決定ToolStripMenuItem.Size = New System.Drawing.Size(329, 40)
-        Me.選択範囲で決定ToolStripMenuItem.Text = "選択範囲　印刷 　(Ctrl + P)"
+        Me.選択範囲を印刷ToolStripMenuItem.Image = My.Resources.Resources.選択印刷
+        Me.選択範囲を印刷ToolStripMenuItem.ImageScaling = System.Windows.Forms.ToolStripItemImageScaling.None
+        Me.選択範囲を印刷ToolStripMenuItem.Name = "選択範囲を印刷ToolStripMenuItem"
+        Me.選択範囲を印刷ToolStripMenuItem.Size = New System.Drawing.Size(329, 40)
+        Me.選択範囲を印刷ToolStripMenuItem.Text = "選択範囲　印刷 　(Ctrl + P)"
         '
         'ToolStripSeparator9
         '
@@ -217,13 +217,13 @@ Partial Class 範囲選択パネル
         Me.ToolStripSeparator7.Name = "ToolStripSeparator7"
         Me.ToolStripSeparator7.Size = New System.Drawing.Size(326, 6)
         '
-        'ToolStripMenuItem1
+        '閉じてやりなおしToolStripMenuItem
         '
-        Me.ToolStripMenuItem1.Image = My.Resources.Resources.閉じる
-        Me.ToolStripMenuItem1.ImageScaling = System.Windows.Forms.ToolStripItemImageScaling.None
-        Me.ToolStripMenuItem1.Name = "ToolStripMenuItem1"
-        Me.ToolStripMenuItem1.Size = New System.Drawing.Size(329, 40)
-        Me.ToolStripMenuItem1.Text = "閉じてやりなおし　　Esc"
+        Me.閉じてやりなおしToolStripMenuItem.Image = My.Resources.Resources.閉じる
+        Me.閉じてやりなおしToolStripMenuItem.ImageScaling = System.Windows.Forms.ToolStripItemImageScaling.None
+        Me.閉じてやりなおしToolStripMenuItem.Name = "閉じてやりなおしToolStripMenuItem"
+        Me.閉じてやりなおしToolStripMenuItem.Size = New System.Drawing.Size(329, 40)
+        Me.閉じてやりなおしToolStripMenuItem.Text = "閉じてやりなおし　　Esc"
         '
         'PN1
         '
@@ -485,7 +485,7 @@ Partial Class 範囲選択パネル
         Me.GroupBox3.Controls.Add(Me.B保存先2ドキュ)
         Me.GroupBox3.Controls.Add(Me.B保存先1デスク)
         Me.GroupBox3.Controls.Add(Me.B保存先0ダウン)
-        Me.GroupBox3.Controls.Add(Me.Button7)
+        Me.GroupBox3.Controls.Add(Me.B保存先を開く)
         Me.GroupBox3.Dock = System.Windows.Forms.DockStyle.Bottom
         Me.GroupBox3.Font = New System.Drawing.Font("MS UI Gothic", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.GroupBox3.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer))
@@ -532,26 +532,26 @@ Partial Class 範囲選択パネル
         Me.B保存先0ダウン.Text = "ダウンロード"
         Me.B保存先0ダウン.UseVisualStyleBackColor = True
         '
-        'Button7
+        'B保存先を開く
         '
-        Me.Button7.Image = My.Resources.Resources._2012フォルダ中
-        Me.Button7.ImageAlign = System.Drawing.ContentAlignment.BottomCenter
-        Me.Button7.Location = New System.Drawing.Point(95, 17)
-        Me.Button7.Name = "Button7"
-        Me.Button7.Size = New System.Drawing.Size(30, 40)
-        Me.Button7.TabIndex = 3
-        Me.Button7.Text = "開く"
-        Me.Button7.TextAlign = System.Drawing.ContentAlignment.BottomCenter
-        Me.Button7.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
-        Me.Button7.UseVisualStyleBackColor = True
+        Me.B保存先を開く.Image = My.Resources.Resources._2012フォルダ中
+        Me.B保存先を開く.ImageAlign = System.Drawing.ContentAlignment.BottomCenter
+        Me.B保存先を開く.Location = New System.Drawing.Point(95, 17)
+        Me.B保存先を開く.Name = "B保存先を開く"
+        Me.B保存先を開く.Size = New System.Drawing.Size(30, 40)
+        Me.B保存先を開く.TabIndex = 3
+        Me.B保存先を開く.Text = "開く"
+        Me.B保存先を開く.TextAlign = System.Drawing.ContentAlignment.BottomCenter
+        Me.B保存先を開く.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
+        Me.B保存先を開く.UseVisualStyleBackColor = True
         '
         'Panel4
         '
         Me.Panel4.Controls.Add(Me.B落書き)
-        Me.Panel4.Controls.Add(Me.Button8)
-        Me.Panel4.Controls.Add(Me.Button3)
-        Me.Panel4.Controls.Add(Me.Button2)
-        Me.Panel4.Controls.Add(Me.Button4)
+        Me.Panel4.Controls.Add(Me.B表示範囲PDF保存)
+        Me.Panel4.Controls.Add(Me.B表示範囲画像保存)
+        Me.Panel4.Controls.Add(Me.B表示範囲コピー)
+        Me.Panel4.Controls.Add(Me.B表示範囲印刷)
         Me.Panel4.Controls.Add(Me.L右ボーダー左)
         Me.Panel4.Controls.Add(Me.L右ボーダー下)
         Me.Panel4.Controls.Add(Me.L右ボーダー右)
@@ -578,62 +578,62 @@ Partial Class 範囲選択パネル
         Me.B落書き.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
         Me.B落書き.UseVisualStyleBackColor = False
         '
-        'Button8
+        'B表示範囲PDF保存
         '
-        Me.Button8.BackColor = System.Drawing.Color.White
-        Me.Button8.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.Button8.Dock = System.Windows.Forms.DockStyle.Top
-        Me.Button8.Image = My.Resources.Resources._006出力PDF
-        Me.Button8.Location = New System.Drawing.Point(10, 224)
-        Me.Button8.Name = "Button8"
-        Me.Button8.Size = New System.Drawing.Size(117, 38)
-        Me.Button8.TabIndex = 13
-        Me.Button8.Text = "PDF保存"
-        Me.Button8.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageBeforeText
-        Me.Button8.UseVisualStyleBackColor = False
+        Me.B表示範囲PDF保存.BackColor = System.Drawing.Color.White
+        Me.B表示範囲PDF保存.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.B表示範囲PDF保存.Dock = System.Windows.Forms.DockStyle.Top
+        Me.B表示範囲PDF保存.Image = My.Resources.Resources._006出力PDF
+        Me.B表示範囲PDF保存.Location = New System.Drawing.Point(10, 224)
+        Me.B表示範囲PDF保存.Name = "B表示範囲PDF保存"
+        Me.B表示範囲PDF保存.Size = New System.Drawing.Size(117, 38)
+        Me.B表示範囲PDF保存.TabIndex = 13
+        Me.B表示範囲PDF保存.Text = "PDF保存"
+        Me.B表示範囲PDF保存.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageBeforeText
+        Me.B表示範囲PDF保存.UseVisualStyleBackColor = False
         '
-        'Button3
+        'B表示範囲画像保存
         '
-        Me.Button3.BackColor = System.Drawing.Color.White
-        Me.Button3.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.Button3.Dock = System.Windows.Forms.DockStyle.Top
-        Me.Button3.Image = My.Resources.Resources._007保存小
-        Me.Button3.Location = New System.Drawing.Point(10, 186)
-        Me.Button3.Name = "Button3"
-        Me.Button3.Size = New System.Drawing.Size(117, 38)
-        Me.Button3.TabIndex = 2
-        Me.Button3.Text = "画像保存"
-        Me.Button3.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageBeforeText
-        Me.Button3.UseVisualStyleBackColor = False
+        Me.B表示範囲画像保存.BackColor = System.Drawing.Color.White
+        Me.B表示範囲画像保存.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.B表示範囲画像保存.Dock = System.Windows.Forms.DockStyle.Top
+        Me.B表示範囲画像保存.Image = My.Resources.Resources._007保存小
+        Me.B表示範囲画像保存.Location = New System.Drawing.Point(10, 186)
+        Me.B表示範囲画像保存.Name = "B表示範囲画像保存"
+        Me.B表示範囲画像保存.Size = New System.Drawing.Size(117, 38)
+        Me.B表示範囲画像保存.TabIndex = 2
+        Me.B表示範囲画像保存.Text = "画像保存"
+        Me.B表示範囲画像保存.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageBeforeText
+        Me.B表示範囲画像保存.UseVisualStyleBackColor = False
         '
-        'Button2
+        'B表示範囲コピー
         '
-        Me.Button2.BackColor = System.Drawing.Color.White
-        Me.Button2.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.Button2.Dock = System.Windows.Forms.DockStyle.Top
-        Me.Button2.Location = New System.Drawing.Point(10, 148)
-        Me.Button2.Name = "Button2"
-        Me.Button2.Size = New System.Drawing.Size(117, 38)
-        Me.Button2.TabIndex = 1
-        Me.Button2.Text = "クリップボード" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "にコピー"
-        Me.Button2.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageBeforeText
-        Me.Button2.UseVisualStyleBackColor = False
+        Me.B表示範囲コピー.BackColor = System.Drawing.Color.White
+        Me.B表示範囲コピー.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.B表示範囲コピー.Dock = System.Windows.Forms.DockStyle.Top
+        Me.B表示範囲コピー.Location = New System.Drawing.Point(10, 148)
+        Me.B表示範囲コピー.Name = "B表示範囲コピー"
+        Me.B表示範囲コピー.Size = New System.Drawing.Size(117, 38)
+        Me.B表示範囲コピー.TabIndex = 1
+        Me.B表示範囲コピー.Text = "クリップボード" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "にコピー"
+        Me.B表示範囲コピー.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageBeforeText
+        Me.B表示範囲コピー.UseVisualStyleBackColor = False
         '
-        'Button4
+        'B表示範囲印刷
         '
-        Me.Button4.BackColor = System.Drawing.Color.White
-        Me.Button4.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.Button4.Dock = System.Windows.Forms.DockStyle.Top
-        Me.Button4.FlatStyle = System.Windows.Forms.FlatStyle.Popup
-        Me.Button4.Image = My.Resources.Resources._001印刷大
-        Me.Button4.Location = New System.Drawing.Point(10, 38)
-        Me.Button4.Name = "Button4"
-        Me.Button4.Size = New System.Drawing.Size(117, 110)
-        Me.Button4.TabIndex = 3
-        Me.Button4.Text = Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "表示範囲を" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "印刷"
-        Me.Button4.TextAlign = System.Drawing.ContentAlignment.BottomCenter
-        Me.Button4.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
-        Me.Button4.UseVisualStyleBackColor = False
+        Me.B表示範囲印刷.BackColor = System.Drawing.Color.White
+        Me.B表示範囲印刷.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.B表示範囲印刷.Dock = System.Windows.Forms.DockStyle.Top
+        Me.B表示範囲印刷.FlatStyle = System.Windows.Forms.FlatStyle.Popup
+        Me.B表示範囲印刷.Image = My.Resources.Resources._001印刷大
+        Me.B表示範囲印刷.Location = New System.Drawing.Point(10, 38)
+        Me.B表示範囲印刷.Name = "B表示範囲印刷"
+        Me.B表示範囲印刷.Size = New System.Drawing.Size(117, 110)
+        Me.B表示範囲印刷.TabIndex = 3
+        Me.B表示範囲印刷.Text = Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "表示範囲を" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "印刷"
+        Me.B表示範囲印刷.TextAlign = System.Drawing.ContentAlignment.BottomCenter
+        Me.B表示範囲印刷.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
+        Me.B表示範囲印刷.UseVisualStyleBackColor = False
         '
         'L右ボーダー左
         '
@@ -1078,7 +1078,7 @@ Partial Class 範囲選択パネル
 
     Friend WithEvents CMS範囲選択後 As ContextMenuStrip
     Friend WithEvents T範囲拡大 As ToolStripMenuItem
-    Friend WithEvents 選択範囲で決定ToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents 選択範囲を印刷ToolStripMenuItem As ToolStripMenuItem
     Friend WithEvents PN1 As Panel
     Friend WithEvents PIC1 As PictureBox
     Friend WithEvents L説明 As Label
@@ -1086,9 +1086,9 @@ Partial Class 範囲選択パネル
     Friend WithEvents 選択範囲をファイル保存ToolStripMenuItem As ToolStripMenuItem
     Friend WithEvents 選択範囲をクリップボードにコピーToolStripMenuItem As ToolStripMenuItem
     Friend WithEvents P決定 As Panel
-    Friend WithEvents Button4 As Button
-    Friend WithEvents Button3 As Button
-    Friend WithEvents Button2 As Button
+    Friend WithEvents B表示範囲印刷 As Button
+    Friend WithEvents B表示範囲画像保存 As Button
+    Friend WithEvents B表示範囲コピー As Button
     Friend WithEvents GroupBox2 As GroupBox
     Friend WithEvents Bボタンモノクロ As RadioButton
     Friend WithEvents Bボタンカラー As RadioButton
@@ -1126,7 +1126,7 @@ Partial Class 範囲選択パネル
     Friend WithEvents CB余白 As ComboBox
     Friend WithEvents ウインドウを閉じるToolStripMenuItem As ToolStripMenuItem
     Friend WithEvents B保存先0ダウン As RadioButton
-    Friend WithEvents Button7 As Button
+    Friend WithEvents B保存先を開く As Button
     Friend WithEvents ネガポジ反転ToolStripMenuItem As ToolStripMenuItem
     Friend WithEvents モノクロ変換ToolStripMenuItem As ToolStripMenuItem
     Friend WithEvents ToolStripSeparator5 As ToolStripSeparator
@@ -1156,9 +1156,9 @@ Partial Class 範囲選択パネル
     Friend WithEvents R種類2 As RadioButton
     Friend WithEvents ToolStripSeparator9 As ToolStripSeparator
     Friend WithEvents Timer1 As Timer
-    Friend WithEvents 選択範囲画像ファイル保存ToolStripMenuItem As ToolStripMenuItem
-    Friend WithEvents Button8 As Button
-    Friend WithEvents ToolStripMenuItem1 As ToolStripMenuItem
+    Friend WithEvents 選択範囲をPDF保存ToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents B表示範囲PDF保存 As Button
+    Friend WithEvents 閉じてやりなおしToolStripMenuItem As ToolStripMenuItem
     Friend WithEvents 保存して落書きToolStripMenuItem As ToolStripMenuItem
     Friend WithEvents ToolStripSeparator1 As ToolStripSeparator
     Friend WithEvents GroupBox6 As GroupBox

@@ -142,7 +142,7 @@ Public Class 範囲選択パネル
 
     End Sub
 
-    Private Sub Form1_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
+    Private Sub 範囲選択パネル_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
         Select Case e.KeyCode
             Case Keys.Escape
                 If プラ指定サイズモードです Then
@@ -309,16 +309,16 @@ Public Class 範囲選択パネル
 
     End Sub
 
-    Private Sub B保存先0デスク_Click(sender As Object, e As EventArgs) Handles B保存先0ダウン.Click
+    Private Sub B保存先0ダウン_Click(sender As Object, e As EventArgs) Handles B保存先0ダウン.Click
         Console.WriteLine("保存先セットゼロ")
         保存先セット(0)
     End Sub
 
-    Private Sub B保存先1デスク新_Click(sender As Object, e As EventArgs) Handles B保存先1デスク.Click
+    Private Sub B保存先1デスク_Click(sender As Object, e As EventArgs) Handles B保存先1デスク.Click
         保存先セット(1)
     End Sub
 
-    Private Sub B保存先2ドキュ新_Click(sender As Object, e As EventArgs) Handles B保存先2ドキュ.Click
+    Private Sub B保存先2ドキュ_Click(sender As Object, e As EventArgs) Handles B保存先2ドキュ.Click
         保存先セット(2)
     End Sub
 
@@ -536,17 +536,17 @@ Public Class 範囲選択パネル
         Me.Close()
     End Sub
 
-    Private Sub Button8_Click(sender As Object, e As EventArgs) Handles B画面1.Click
+    Private Sub B画面1_Click(sender As Object, e As EventArgs) Handles B画面1.Click
         画像表示全体()
         Timer2.Enabled = False
     End Sub
 
-    Private Sub Button7_Click(sender As Object, e As EventArgs) Handles B画面2.Click
+    Private Sub B画面2_Click(sender As Object, e As EventArgs) Handles B画面2.Click
         画像表示活動()
         Timer2.Enabled = False
     End Sub
 
-    Private Sub Button6_Click(sender As Object, e As EventArgs) Handles B画面3.Click
+    Private Sub B画面3_Click(sender As Object, e As EventArgs) Handles B画面3.Click
         コマンドモニター切替()
         Timer2.Enabled = False
     End Sub
@@ -568,7 +568,7 @@ Public Class 範囲選択パネル
 
     End Sub
 
-    Private Sub PictureBox1_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PIC1.MouseDown
+    Private Sub PIC1_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PIC1.MouseDown
         If e.Button = Windows.Forms.MouseButtons.Right Or e.Button = Windows.Forms.MouseButtons.Middle Then
             TextBoxNewSize = New Size(e.X, e.Y)
 
@@ -744,7 +744,7 @@ Public Class 範囲選択パネル
         End If
     End Sub
 
-    Private Sub PictureBox1_Paint(ByVal sender As System.Object,
+    Private Sub PIC1_Paint(ByVal sender As System.Object,
             ByVal e As System.Windows.Forms.PaintEventArgs) _
             Handles PIC1.Paint
         If プラ_フルスクリーンモードです Then
@@ -794,7 +794,7 @@ Public Class 範囲選択パネル
         Exit Sub
     End Sub
 
-    Private Sub 選択範囲を拡大表示ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles T範囲拡大.Click
+    Private Sub T範囲拡大_Click(sender As Object, e As EventArgs) Handles T範囲拡大.Click
         CMSコマンド選択範囲を拡大()
     End Sub
 
@@ -896,7 +896,7 @@ Public Class 範囲選択パネル
         画像表示全体()
     End Sub
 
-    Private Sub Button4_Click(sender As Object, e As EventArgs) Handles Button4.Click
+    Private Sub B表示範囲印刷_Click(sender As Object, e As EventArgs) Handles B表示範囲印刷.Click
         Dim My_ボックスの値 As MsgBoxResult = MsgBox("現在の表示範囲を印刷しますか？", MsgBoxStyle.YesNo, "確認")
         If My_ボックスの値 = MsgBoxResult.Yes Then
 
@@ -1098,11 +1098,11 @@ Public Class 範囲選択パネル
         Me.Close()
     End Sub
 
-    Private Sub 選択範囲で決定ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles 選択範囲で決定ToolStripMenuItem.Click
+    Private Sub 選択範囲を印刷ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles 選択範囲を印刷ToolStripMenuItem.Click
         コマンド印刷選択範囲()
     End Sub
 
-    Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
+    Private Sub B表示範囲画像保存_Click(sender As Object, e As EventArgs) Handles B表示範囲画像保存.Click
         コマンド画像保存(False, False)
     End Sub
 
@@ -1110,19 +1110,19 @@ Public Class 範囲選択パネル
         コマンド画像保存(True, False)
     End Sub
 
-    Private Sub Button8_Click_1(sender As Object, e As EventArgs) Handles Button8.Click
+    Private Sub B表示範囲PDF保存_Click(sender As Object, e As EventArgs) Handles B表示範囲PDF保存.Click
         コマンド画像保存(False, True)
     End Sub
 
-    Private Sub 選択範囲画像ファイル保存ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles 選択範囲画像ファイル保存ToolStripMenuItem.Click
+    Private Sub 選択範囲をPDF保存ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles 選択範囲をPDF保存ToolStripMenuItem.Click
         コマンド画像保存(True, True)
     End Sub
 
-    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
+    Private Sub B表示範囲コピー_Click(sender As Object, e As EventArgs) Handles B表示範囲コピー.Click
         コマンドコピー表示範囲()
     End Sub
 
-    Private Sub Button7_Click_1(sender As Object, e As EventArgs) Handles Button7.Click
+    Private Sub B保存先を開く_Click(sender As Object, e As EventArgs) Handles B保存先を開く.Click
         共通コマンド保存先開く()
     End Sub
 
@@ -1227,19 +1227,19 @@ Public Class 範囲選択パネル
     End Sub
 
 
-    Private Sub サイズを変更するToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles Bサイズ変更.Click
+    Private Sub Bサイズ変更_Click(sender As Object, e As EventArgs) Handles Bサイズ変更.Click
         呼出コマンドCMS右クリ()
     End Sub
 
-    Private Sub 画像選択4_Click(sender As Object, e As EventArgs) Handles R種類0.Click
+    Private Sub R種類0_Click(sender As Object, e As EventArgs) Handles R種類0.Click
         Console.WriteLine("画像選択クリック0")
     End Sub
 
-    Private Sub 画像選択1_Click(sender As Object, e As EventArgs) Handles R種類1.Click
+    Private Sub R種類1_Click(sender As Object, e As EventArgs) Handles R種類1.Click
         Console.WriteLine("画像選択クリック1")
     End Sub
 
-    Private Sub 画像選択2_Click(sender As Object, e As EventArgs) Handles R種類2.Click
+    Private Sub R種類2_Click(sender As Object, e As EventArgs) Handles R種類2.Click
         Console.WriteLine("画像選択クリック2")
     End Sub
 
@@ -1247,15 +1247,15 @@ Public Class 範囲選択パネル
         Console.WriteLine("画像選択クリック3")
     End Sub
 
-    Private Sub R種類_MouseDown1(sender As Object, e As MouseEventArgs) Handles R種類0.MouseDown
+    Private Sub R種類0_MouseDown(sender As Object, e As MouseEventArgs) Handles R種類0.MouseDown
         Console.WriteLine("画像選択まうすだ０")
         画像種類セット(0)
     End Sub
-    Private Sub R種類_MouseDown2(sender As Object, e As MouseEventArgs) Handles R種類1.MouseDown
+    Private Sub R種類1_MouseDown(sender As Object, e As MouseEventArgs) Handles R種類1.MouseDown
         Console.WriteLine("画像選択まうすだ１")
         画像種類セット(1)
     End Sub
-    Private Sub R種類_MouseDown3(sender As Object, e As MouseEventArgs) Handles R種類2.MouseDown
+    Private Sub R種類2_MouseDown(sender As Object, e As MouseEventArgs) Handles R種類2.MouseDown
         Console.WriteLine("画像選択まうすだ２")
         画像種類セット(2)
     End Sub
@@ -1289,7 +1289,7 @@ Public Class 範囲選択パネル
         コマンドモノクロ変換()
     End Sub
 
-    Private Sub ToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem1.Click
+    Private Sub 閉じてやりなおしToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles 閉じてやりなおしToolStripMenuItem.Click
         Me.Close()
     End Sub
 

@@ -45,7 +45,7 @@ Partial Class 設定パネル
         Me.Label1 = New System.Windows.Forms.Label()
         Me.パネル閉じる = New System.Windows.Forms.Panel()
         Me.Bキャンセル = New System.Windows.Forms.Button()
-        Me.Button2 = New System.Windows.Forms.Button()
+        Me.B設定初期化 = New System.Windows.Forms.Button()
         Me.Chショートカット使う = New System.Windows.Forms.CheckBox()
         Me.パネルホットキー = New System.Windows.Forms.Panel()
         Me.Gキー設定 = New System.Windows.Forms.GroupBox()
@@ -59,8 +59,8 @@ Partial Class 設定パネル
         Me.Label3 = New System.Windows.Forms.Label()
         Me.Label2 = New System.Windows.Forms.Label()
         Me.パネル操作 = New System.Windows.Forms.Panel()
-        Me.Button4 = New System.Windows.Forms.Button()
-        Me.Button3 = New System.Windows.Forms.Button()
+        Me.B落書き = New System.Windows.Forms.Button()
+        Me.Bモニター表示倍率 = New System.Windows.Forms.Button()
         Me.Panel1 = New System.Windows.Forms.Panel()
         Me.Ch起動直後トレイ = New System.Windows.Forms.CheckBox()
         Me.Label6 = New System.Windows.Forms.Label()
@@ -384,7 +384,7 @@ Partial Class 設定パネル
         'パネル閉じる
         '
         Me.パネル閉じる.Controls.Add(Me.Bキャンセル)
-        Me.パネル閉じる.Controls.Add(Me.Button2)
+        Me.パネル閉じる.Controls.Add(Me.B設定初期化)
         Me.パネル閉じる.Controls.Add(Me.B次へ)
         Me.パネル閉じる.Dock = System.Windows.Forms.DockStyle.Bottom
         Me.パネル閉じる.Font = New System.Drawing.Font("MS UI Gothic", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
@@ -409,19 +409,19 @@ Partial Class 設定パネル
         Me.Bキャンセル.UseVisualStyleBackColor = False
         Me.Bキャンセル.Visible = False
         '
-        'Button2
+        'B設定初期化
         '
-        Me.Button2.BackColor = System.Drawing.SystemColors.Control
-        Me.Button2.FlatStyle = System.Windows.Forms.FlatStyle.System
-        Me.Button2.Font = New System.Drawing.Font("MS UI Gothic", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.Button2.ForeColor = System.Drawing.Color.Black
-        Me.Button2.Location = New System.Drawing.Point(294, 7)
-        Me.Button2.Margin = New System.Windows.Forms.Padding(4)
-        Me.Button2.Name = "Button2"
-        Me.Button2.Size = New System.Drawing.Size(63, 43)
-        Me.Button2.TabIndex = 12
-        Me.Button2.Text = "設定" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "初期化"
-        Me.Button2.UseVisualStyleBackColor = False
+        Me.B設定初期化.BackColor = System.Drawing.SystemColors.Control
+        Me.B設定初期化.FlatStyle = System.Windows.Forms.FlatStyle.System
+        Me.B設定初期化.Font = New System.Drawing.Font("MS UI Gothic", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.B設定初期化.ForeColor = System.Drawing.Color.Black
+        Me.B設定初期化.Location = New System.Drawing.Point(294, 7)
+        Me.B設定初期化.Margin = New System.Windows.Forms.Padding(4)
+        Me.B設定初期化.Name = "B設定初期化"
+        Me.B設定初期化.Size = New System.Drawing.Size(63, 43)
+        Me.B設定初期化.TabIndex = 12
+        Me.B設定初期化.Text = "設定" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "初期化"
+        Me.B設定初期化.UseVisualStyleBackColor = False
         '
         'Chショートカット使う
         '
@@ -597,8 +597,8 @@ Partial Class 設定パネル
         'パネル操作
         '
         Me.パネル操作.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.パネル操作.Controls.Add(Me.Button4)
-        Me.パネル操作.Controls.Add(Me.Button3)
+        Me.パネル操作.Controls.Add(Me.B落書き)
+        Me.パネル操作.Controls.Add(Me.Bモニター表示倍率)
         Me.パネル操作.Controls.Add(Me.Panel1)
         Me.パネル操作.Controls.Add(Me.Label1)
         Me.パネル操作.Dock = System.Windows.Forms.DockStyle.Fill
@@ -607,29 +607,29 @@ Partial Class 設定パネル
         Me.パネル操作.Size = New System.Drawing.Size(231, 439)
         Me.パネル操作.TabIndex = 19
         '
-        'Button4
+        'B落書き
         '
-        Me.Button4.Font = New System.Drawing.Font("MS UI Gothic", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.Button4.Image = My.Resources.Resources.落書き
-        Me.Button4.Location = New System.Drawing.Point(9, 113)
-        Me.Button4.Name = "Button4"
-        Me.Button4.Size = New System.Drawing.Size(194, 45)
-        Me.Button4.TabIndex = 19
-        Me.Button4.Text = "落書き機能を使う"
-        Me.Button4.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageBeforeText
-        Me.Button4.UseVisualStyleBackColor = True
+        Me.B落書き.Font = New System.Drawing.Font("MS UI Gothic", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.B落書き.Image = My.Resources.Resources.落書き
+        Me.B落書き.Location = New System.Drawing.Point(9, 113)
+        Me.B落書き.Name = "B落書き"
+        Me.B落書き.Size = New System.Drawing.Size(194, 45)
+        Me.B落書き.TabIndex = 19
+        Me.B落書き.Text = "落書き機能を使う"
+        Me.B落書き.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageBeforeText
+        Me.B落書き.UseVisualStyleBackColor = True
         '
-        'Button3
+        'Bモニター表示倍率
         '
-        Me.Button3.Font = New System.Drawing.Font("MS UI Gothic", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.Button3.Image = My.Resources.Resources.スクリーン画像
-        Me.Button3.Location = New System.Drawing.Point(9, 62)
-        Me.Button3.Name = "Button3"
-        Me.Button3.Size = New System.Drawing.Size(194, 45)
-        Me.Button3.TabIndex = 18
-        Me.Button3.Text = "モニターの" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "表示倍率登録"
-        Me.Button3.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageBeforeText
-        Me.Button3.UseVisualStyleBackColor = True
+        Me.Bモニター表示倍率.Font = New System.Drawing.Font("MS UI Gothic", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.Bモニター表示倍率.Image = My.Resources.Resources.スクリーン画像
+        Me.Bモニター表示倍率.Location = New System.Drawing.Point(9, 62)
+        Me.Bモニター表示倍率.Name = "Bモニター表示倍率"
+        Me.Bモニター表示倍率.Size = New System.Drawing.Size(194, 45)
+        Me.Bモニター表示倍率.TabIndex = 18
+        Me.Bモニター表示倍率.Text = "モニターの" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "表示倍率登録"
+        Me.Bモニター表示倍率.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageBeforeText
+        Me.Bモニター表示倍率.UseVisualStyleBackColor = True
         '
         'Panel1
         '
@@ -834,7 +834,7 @@ Partial Class 設定パネル
     Friend WithEvents Lタイトル右下 As System.Windows.Forms.Label
     Friend WithEvents Label1 As System.Windows.Forms.Label
     Friend WithEvents パネル閉じる As System.Windows.Forms.Panel
-    Friend WithEvents Button2 As System.Windows.Forms.Button
+    Friend WithEvents B設定初期化 As System.Windows.Forms.Button
     Friend WithEvents Chショートカット使う As System.Windows.Forms.CheckBox
     Friend WithEvents パネルホットキー As System.Windows.Forms.Panel
     Friend WithEvents パネル操作 As System.Windows.Forms.Panel
@@ -850,10 +850,10 @@ Partial Class 設定パネル
     Friend WithEvents Panel1 As System.Windows.Forms.Panel
     Friend WithEvents Label6 As System.Windows.Forms.Label
     Friend WithEvents Ch起動直後トレイ As System.Windows.Forms.CheckBox
-    Friend WithEvents Button3 As System.Windows.Forms.Button
+    Friend WithEvents Bモニター表示倍率 As System.Windows.Forms.Button
     Friend WithEvents Rキー6 As System.Windows.Forms.RadioButton
     Friend WithEvents Rキー5 As System.Windows.Forms.RadioButton
-    Friend WithEvents Button4 As System.Windows.Forms.Button
+    Friend WithEvents B落書き As System.Windows.Forms.Button
     Friend WithEvents G向き As System.Windows.Forms.GroupBox
     Friend WithEvents R縦横タテ As System.Windows.Forms.RadioButton
     Friend WithEvents R縦横ヨコ As System.Windows.Forms.RadioButton

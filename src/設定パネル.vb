@@ -200,15 +200,15 @@ Public Class 設定パネル
         画像種類セット(3)
     End Sub
 
-    Private Sub B保存先0デスク_Click(sender As Object, e As EventArgs) Handles B保存先0ダウン.Click
+    Private Sub B保存先0ダウン_Click(sender As Object, e As EventArgs) Handles B保存先0ダウン.Click
         保存先セット(0)
     End Sub
 
-    Private Sub B保存先1デスク新_Click(sender As Object, e As EventArgs) Handles B保存先1デスク.Click
+    Private Sub B保存先1デスク_Click(sender As Object, e As EventArgs) Handles B保存先1デスク.Click
         保存先セット(1)
     End Sub
 
-    Private Sub B保存先2ドキュ新_Click(sender As Object, e As EventArgs) Handles B保存先2ドキュ.Click
+    Private Sub B保存先2ドキュ_Click(sender As Object, e As EventArgs) Handles B保存先2ドキュ.Click
         保存先セット(2)
     End Sub
 
@@ -225,7 +225,7 @@ Public Class 設定パネル
         画面更新()
     End Sub
 
-    Private Sub 範囲選択パネル_Shown(sender As Object, e As EventArgs) Handles Me.Shown
+    Private Sub 設定パネル_Shown(sender As Object, e As EventArgs) Handles Me.Shown
         Activate()
 
         TopMost = True
@@ -285,12 +285,12 @@ Public Class 設定パネル
 
     End Sub
 
-    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles B次へ.Click
+    Private Sub B次へ_Click(sender As Object, e As EventArgs) Handles B次へ.Click
 
         Me.Close()
     End Sub
 
-    Private Sub CheckBox２_Click(sender As Object, e As EventArgs) Handles Chショートカット使う.Click
+    Private Sub Chショートカット使う_Click(sender As Object, e As EventArgs) Handles Chショートカット使う.Click
         My.Settings.判定ショートカット使う = Not My.Settings.判定ショートカット使う
         My.Settings.Save()
 
@@ -308,7 +308,7 @@ Public Class 設定パネル
 
     End Sub
 
-    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
+    Private Sub B設定初期化_Click(sender As Object, e As EventArgs) Handles B設定初期化.Click
         If MsgBox("設定を初期化しますか？", MsgBoxStyle.YesNo, "確認") = MsgBoxResult.Yes Then
 
             My.Settings.Reset()
@@ -330,26 +330,26 @@ Public Class 設定パネル
         MsgBox("変更は再起動後に有効になります")
     End Sub
 
-    Private Sub Rキー_MouseDown1(sender As Object, e As MouseEventArgs) Handles Rキー1.MouseDown
+    Private Sub Rキー1_MouseDown(sender As Object, e As MouseEventArgs) Handles Rキー1.MouseDown
         キー変更(1)
     End Sub
 
-    Private Sub Rキー_MouseDown2(sender As Object, e As MouseEventArgs) Handles Rキー2.MouseDown
+    Private Sub Rキー2_MouseDown(sender As Object, e As MouseEventArgs) Handles Rキー2.MouseDown
         キー変更(2)
     End Sub
 
-    Private Sub Rキー_MouseDown3(sender As Object, e As MouseEventArgs) Handles Rキー3.MouseDown
+    Private Sub Rキー3_MouseDown(sender As Object, e As MouseEventArgs) Handles Rキー3.MouseDown
         キー変更(3)
     End Sub
-    Private Sub Rキー_MouseDown4(sender As Object, e As MouseEventArgs) Handles Rキー4.MouseDown
+    Private Sub Rキー4_MouseDown(sender As Object, e As MouseEventArgs) Handles Rキー4.MouseDown
         キー変更(4)
     End Sub
 
 
-    Private Sub Rキー_MouseDown5(sender As Object, e As MouseEventArgs) Handles Rキー5.MouseDown
+    Private Sub Rキー5_MouseDown(sender As Object, e As MouseEventArgs) Handles Rキー5.MouseDown
         キー変更(5)
     End Sub
-    Private Sub Rキー_MouseDown6(sender As Object, e As MouseEventArgs) Handles Rキー6.MouseDown
+    Private Sub Rキー6_MouseDown(sender As Object, e As MouseEventArgs) Handles Rキー6.MouseDown
         キー変更(6)
     End Sub
 
@@ -360,7 +360,7 @@ Public Class 設定パネル
         画面更新()
     End Sub
 
-    Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
+    Private Sub Bモニター表示倍率_Click(sender As Object, e As EventArgs) Handles Bモニター表示倍率.Click
         呼出コマンド_モニター指定ダイアログ()
 
     End Sub
@@ -408,7 +408,7 @@ Public Class 設定パネル
 
     End Sub
 
-    Private Sub Button4_Click(sender As Object, e As EventArgs) Handles Button4.Click
+    Private Sub B落書き_Click(sender As Object, e As EventArgs) Handles B落書き.Click
         共通モジュール.共通コマンド落書きソフトダウンロード()
     End Sub
 

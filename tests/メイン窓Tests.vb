@@ -26,7 +26,7 @@ Public Class メイン窓Tests
     <Fact>
     Sub 起動_初回は初期窓のはじめるを保存し_キーを登録する()
         設定初期化()
-        答える(Of 初期窓)(Sub(f) f.Button1.PerformClick())
+        答える(Of 初期窓)(Sub(f) f.Bはじめる.PerformClick())
         Using 窓 = 片付け付き(New メイン窓())
             窓.Show()
             Application.DoEvents()
@@ -79,7 +79,7 @@ Public Class メイン窓Tests
             答える(Of タイマー窓)(Sub(t)
                                   始め = t.L残時間.Text
                                   ' Any other start is cancelled, as one from 0 or below never ends on its own.
-                                  If 始め <> "3" Then t.Button1.PerformClick()
+                                  If 始め <> "3" Then t.Bキャンセル.PerformClick()
                               End Sub)
             答える(Of 範囲選択パネル)(Sub(p) p.Close())
             窓.CMSタイマー3.PerformClick()
@@ -88,7 +88,7 @@ Public Class メイン窓Tests
             Assert.Equal(0, My.Settings.タイマー時間)
 
             モジュ全体スキャン = Nothing
-            答える(Of タイマー窓)(Sub(t) t.Button1.PerformClick())
+            答える(Of タイマー窓)(Sub(t) t.Bキャンセル.PerformClick())
             窓.CMSタイマー1.PerformClick()
             Assert.Null(モジュ全体スキャン)
         End Using
@@ -169,7 +169,7 @@ Public Class メイン窓Tests
             Assert.True(窓.CMSメイン.Visible)
             内部(窓, "CMSメイン_MouseLeave", 窓.CMSメイン, EventArgs.Empty)
             Assert.False(窓.CMSメイン.Visible)
-            窓.ToolStripButton2.PerformClick()
+            窓.TBタスクトレイ.PerformClick()
             Assert.False(窓.Visible)
             窓.終了ToolStripMenuItem.PerformClick()
             Assert.True(窓.IsDisposed)

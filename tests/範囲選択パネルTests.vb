@@ -18,7 +18,7 @@ Public Class 範囲選択パネルTests
 
     ''' <summary>A left drag on the shown image from (x1, y1) to (x2, y2).</summary>
     Shared Sub ドラッグ(画面 As 範囲選択パネル, x1 As Integer, y1 As Integer, x2 As Integer, y2 As Integer)
-        内部(画面, "PictureBox1_MouseDown", 画面.PIC1, New MouseEventArgs(MouseButtons.Left, 1, x1, y1, 0))
+        内部(画面, "PIC1_MouseDown", 画面.PIC1, New MouseEventArgs(MouseButtons.Left, 1, x1, y1, 0))
         内部(画面, "PIC1_MouseMove", 画面.PIC1, New MouseEventArgs(MouseButtons.Left, 0, x2, y2, 0))
         内部(画面, "PIC1_MouseUp", 画面.PIC1, New MouseEventArgs(MouseButtons.Left, 1, x2, y2, 0))
     End Sub
@@ -81,7 +81,7 @@ Public Class 範囲選択パネルTests
             Assert.True(Clipboard.ContainsImage())
             画面.Ch今回閉じない.Checked = False
             Clipboard.Clear()
-            画面.Button2.PerformClick()
+            画面.B表示範囲コピー.PerformClick()
             Assert.True(Clipboard.ContainsImage())
             Assert.True(画面.IsDisposed)
         End Using
@@ -111,7 +111,7 @@ Public Class 範囲選択パネルTests
         Using 画面 = 開いた画面()
             Dim 前 = 今日のファイル()
             モジュ_PD.PrinterSettings.PrinterName = "PDF"
-            Assert.Throws(Of Win32Exception)(Sub() 画面.Button8.PerformClick())
+            Assert.Throws(Of Win32Exception)(Sub() 画面.B表示範囲PDF保存.PerformClick())
             Dim 新 = 今日のファイル().Except(前).Single()
             Assert.Matches("^画面スキャン\d{3}_\d{14}\.pdf$", IO.Path.GetFileName(新))
             Assert.True(New IO.FileInfo(新).Length > 0)
@@ -129,7 +129,7 @@ Public Class 範囲選択パネルTests
             答える(Function(f) f.Text = "Print", Sub(f) ボタン(f, "OK").PerformClick())
             ' Mono lists A3 and A4 as Custom paper, so the page setup dialog follows.
             答える(Function(f) f.Text = "Page Setup", Sub(f) ボタン(f, "OK").PerformClick())
-            画面.Button4.PerformClick()
+            画面.B表示範囲印刷.PerformClick()
             Assert.True(モジュ_PD.DefaultPageSettings.Landscape)
             Assert.Equal(モジュ_PD.PrinterSettings.PrinterName, モジュ前回プリンタ)
             Assert.True(画面.IsDisposed)
@@ -184,11 +184,11 @@ Public Class 範囲選択パネルTests
             答える(Of 切抜サイズフォーム)(Sub(f)
                                       f.N幅.Value = 40
                                       f.N高.Value = 30
-                                      f.Button1.PerformClick()
+                                      f.BOK.PerformClick()
                                   End Sub)
             画面.Bサイズ他.PerformClick()
             Assert.Equal((40, 30), (My.Settings.前回切抜幅, My.Settings.前回切抜高))
-            答える(Of 切抜サイズフォーム)(Sub(f) f.Button2.PerformClick())
+            答える(Of 切抜サイズフォーム)(Sub(f) f.Bキャンセル.PerformClick())
             画面.Bサイズ他.PerformClick()
             Assert.Equal((40, 30), (My.Settings.前回切抜幅, My.Settings.前回切抜高))
             画面.B前回サイズ.PerformClick()
@@ -227,7 +227,7 @@ Public Class 範囲選択パネルTests
             内部(画面, "CH明るめ印刷する_Click", 画面.CH明るめ印刷する, Nothing)
             画面.R用紙A3タテ.PerformClick()
             画面.B保存先2ドキュ.PerformClick()
-            内部(画面, "R種類_MouseDown3", 画面.R種類2, Nothing)
+            内部(画面, "R種類2_MouseDown", 画面.R種類2, Nothing)
             Assert.Equal((True, 2, 2, 2), (My.Settings.判定明るめ印刷する, My.Settings.印刷用紙番号, My.Settings.保存先, My.Settings.種類番号))
             画面.Bボタンモノクロ.PerformClick()
             Assert.True(My.Settings.判定モノクロです)
@@ -248,9 +248,9 @@ Public Class 範囲選択パネルTests
     Sub 閉じる_Escを2回で閉じる()
         Using 画面 = 開いた画面()
             Dim Esc As New KeyEventArgs(Keys.Escape)
-            内部(画面, "Form1_KeyDown", 画面, Esc)
+            内部(画面, "範囲選択パネル_KeyDown", 画面, Esc)
             Assert.False(画面.IsDisposed)
-            内部(画面, "Form1_KeyDown", 画面, Esc)
+            内部(画面, "範囲選択パネル_KeyDown", 画面, Esc)
             Assert.True(画面.IsDisposed)
         End Using
     End Sub
@@ -259,14 +259,14 @@ Public Class 範囲選択パネルTests
     Sub 閉じる確認_いいえで残り_はいと今後確認しないで閉じて次から聞かない()
         Using 画面 = 開いた画面()
             My.Settings.閉じる確認をする = True
-            答える(Of 確認フォーム)(Sub(f) f.Button2.PerformClick())
+            答える(Of 確認フォーム)(Sub(f) f.Bいいえ.PerformClick())
             画面.ウインドウを閉じるToolStripMenuItem.PerformClick()
             Assert.False(画面.IsDisposed)
             Assert.False(画面.Timer2.Enabled)
 
             答える(Of 確認フォーム)(Sub(f)
                                   f.Ch今後.Checked = True
-                                  f.Button1.PerformClick()
+                                  f.Bはい.PerformClick()
                               End Sub)
             画面.Close()
             Assert.True(画面.IsDisposed)
