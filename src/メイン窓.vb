@@ -255,10 +255,9 @@ Public Class メイン窓
             Me.Visible = False
             ' When the delay is above 0, the main window is hidden during the countdown;
             ' cancelling it returns without scanning.
-            Dim hogeform As New タイマー窓(My.Settings.タイマー時間)
-            hogeform.ShowDialog()
-            Dim fukuaki As Boolean = hogeform.キャンセルです
-            Select Case fukuaki
+            Dim タイマーフォーム As New タイマー窓(My.Settings.タイマー時間)
+            タイマーフォーム.ShowDialog()
+            Select Case タイマーフォーム.キャンセルです
                 Case False
                 Case True
                     Call 最小化()

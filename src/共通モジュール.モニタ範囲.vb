@@ -113,53 +113,53 @@ Partial Module 共通モジュール
         '
         'モニター情報を一覧化
         '
-        For Each 物 As Screen In Screen.AllScreens
+        For Each 画面 As Screen In Screen.AllScreens
             Dim m As New モニタクラス
-            m.セットモニタ(物)
+            m.セットモニタ(画面)
             新操作リスト.Add(m)
         Next
 
         '
         '全体サイズを取得
         '
-        Dim Fが図変更アリ As Boolean = False
+        Dim 変更あり As Boolean = False
         ' A missing stored list always counts as a change, so the first run saves the current
         ' monitors.
         If IsNothing(オリジナル.Default.モニタリスト) Then
             オリジナル.Default.モニタリスト = New List(Of モニタクラス)
-            Fが図変更アリ = True
+            変更あり = True
         Else
             If 新操作リスト.Count <> オリジナル.Default.モニタリスト.Count Then
-                Fが図変更アリ = True
+                変更あり = True
             Else
                 ' Name, primary flag, width, height, X and Y are compared.
                 For iX As Integer = 0 To 新操作リスト.Count - 1
                     Dim 新 As モニタクラス = 新操作リスト(iX)
                     Dim 旧 As モニタクラス = オリジナル.Default.モニタリスト(iX)
                     If 新.デバイス名 <> 旧.デバイス名 Then
-                        Fが図変更アリ = True
+                        変更あり = True
                     End If
                     If 新.メインモニターです <> 旧.メインモニターです Then
-                        Fが図変更アリ = True
+                        変更あり = True
                     End If
                     If 新.画面レクトWIN座標倍率無視.Width <> 旧.画面レクトWIN座標倍率無視.Width Then
-                        Fが図変更アリ = True
+                        変更あり = True
                     End If
                     If 新.画面レクトWIN座標倍率無視.Height <> 旧.画面レクトWIN座標倍率無視.Height Then
-                        Fが図変更アリ = True
+                        変更あり = True
                     End If
                     If 新.画面レクトWIN座標倍率無視.X <> 旧.画面レクトWIN座標倍率無視.X Then
-                        Fが図変更アリ = True
+                        変更あり = True
                     End If
                     If 新.画面レクトWIN座標倍率無視.Y <> 旧.画面レクトWIN座標倍率無視.Y Then
-                        Fが図変更アリ = True
+                        変更あり = True
                     End If
                 Next
             End If
         End If
         ' The stored list must be replaced before the four rectangles below, because they read it
         ' rather than 新操作リスト.
-        If Fが図変更アリ Then
+        If 変更あり Then
             オリジナル.Default.モニタリスト = 新操作リスト
             オリジナル.Default.Save()
         End If

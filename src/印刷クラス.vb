@@ -41,15 +41,15 @@ Public Class 印刷クラス
         プラ_印刷イメージ = New Bitmap(引画像)
 
         モジュ_PD.DocumentName = "画面そのまま印刷。。。"
-        Dim PrintDialog001 As New System.Windows.Forms.PrintDialog
-        PrintDialog001.Document = モジュ_PD
+        Dim 印刷ダイアログ As New System.Windows.Forms.PrintDialog
+        印刷ダイアログ.Document = モジュ_PD
         '-----------------------------------------------------------
         ' PrintDialog で問い合わせ --------------------------
         '-----------------------------------------------------------
         If プラPDF印刷です = True Then
             モジュ_PD.PrinterSettings.PrinterName = "Microsoft Print to PDF"
         Else
-            If PrintDialog001.ShowDialog <> Windows.Forms.DialogResult.OK _
+            If 印刷ダイアログ.ShowDialog <> Windows.Forms.DialogResult.OK _
             Then
                 'キャンセル
                 Exit Sub
@@ -108,13 +108,13 @@ Public Class 印刷クラス
             モジュ_PD.Print()
         Else
             If 判定普通サイズあり = True Then
-                Dim PrintDialog002 As New System.Windows.Forms.PageSetupDialog
-                PrintDialog002.Document = モジュ_PD
+                Dim ページ設定ダイアログ As New System.Windows.Forms.PageSetupDialog
+                ページ設定ダイアログ.Document = モジュ_PD
 
                 ' Only paper and printer stay editable; orientation was set above.
-                PrintDialog002.AllowMargins = False
-                PrintDialog002.AllowOrientation = False
-                If PrintDialog002.ShowDialog <> Windows.Forms.DialogResult.OK Then
+                ページ設定ダイアログ.AllowMargins = False
+                ページ設定ダイアログ.AllowOrientation = False
+                If ページ設定ダイアログ.ShowDialog <> Windows.Forms.DialogResult.OK Then
                     'キャンセル
                     Exit Sub
                 End If

@@ -31,7 +31,7 @@ Module 標準
     Public Function パス取得保存ファイルパス(ByVal 親フォルダパス As String, PDFです As Boolean) As String
         ' The number is formatted to three digits, e.g. 画面スキャン007_ followed by the 14-digit time
         ' string.
-        Dim Idu通し番号 As String = "画面スキャン" & My.Settings.出力通し番号.ToString("000")
+        Dim 通し番号名 As String = "画面スキャン" & My.Settings.出力通し番号.ToString("000")
         ' The counter is advanced and saved before any file is written, so a failed save still
         ' uses up a number.
         My.Settings.出力通し番号 += 1
@@ -41,27 +41,27 @@ Module 標準
         End If
         My.Settings.Save()
 
-        Dim file名 As String = ""   'フォルダは考慮しないファイル名のみ
+        Dim ファイル名 As String = ""   'フォルダは考慮しないファイル名のみ
         Dim 保存使用文字 = 今の時間文字列()
 
         If PDFです Then
-            file名 = Idu通し番号 & "_" & 保存使用文字 & ".pdf"
+            ファイル名 = 通し番号名 & "_" & 保存使用文字 & ".pdf"
         Else
 
             ' 0 is jpg, 1 is bmp and 2 is gif; any other value leaves the file name empty and the
             ' folder path alone is returned.
             Select Case My.Settings.種類番号
                 Case 0
-                    file名 = Idu通し番号 & "_" & 保存使用文字 & ".jpg"
+                    ファイル名 = 通し番号名 & "_" & 保存使用文字 & ".jpg"
                 Case 1
-                    file名 = Idu通し番号 & "_" & 保存使用文字 & ".bmp"
+                    ファイル名 = 通し番号名 & "_" & 保存使用文字 & ".bmp"
                 Case 2
-                    file名 = Idu通し番号 & "_" & 保存使用文字 & ".gif"
+                    ファイル名 = 通し番号名 & "_" & 保存使用文字 & ".gif"
             End Select
         End If
 
 
-        Return IO.Path.Combine(親フォルダパス, file名)
+        Return IO.Path.Combine(親フォルダパス, ファイル名)
     End Function
     '-----------------------------------------------------------------------
     Public Function 今の時間文字列() As String

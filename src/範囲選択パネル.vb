@@ -19,7 +19,7 @@ Public Class 範囲選択パネル
     Dim プラ_トリミングレクト_元画像サイズ内での位置_次の As Rectangle
     Dim プラ_選択範囲PIC内サイズ As Size
 
-    Dim TextBoxNewSize As Size
+    Dim mouseDownOffset As Size
     Dim mouseDownPoint As Point
     Dim ドラッグしてません As Boolean = True
     Dim 操作開始 As Boolean = False
@@ -201,12 +201,12 @@ Public Class 範囲選択パネル
             Case 50
                 CB余白.Text = "余白50"
             Case Else
-                Dim 三十 As Integer = 15
+                Dim 標準余白 As Integer = 15
 
-                My.Settings.余白上 = 三十
-                My.Settings.余白下 = 三十
-                My.Settings.余白左 = 三十
-                My.Settings.余白右 = 三十
+                My.Settings.余白上 = 標準余白
+                My.Settings.余白下 = 標準余白
+                My.Settings.余白左 = 標準余白
+                My.Settings.余白右 = 標準余白
 
                 My.Settings.Save()
 
@@ -419,13 +419,13 @@ Public Class 範囲選択パネル
         End If
 
         Dim My_Rsu_width As Integer = My_Image.Width * プラ_m表示倍率
-        Dim My_Rsu_hieght As Integer = My_Image.Height * プラ_m表示倍率
+        Dim My_Rsu_height As Integer = My_Image.Height * プラ_m表示倍率
 
         If My_Rsu_width <= 60 Then My_Rsu_width = 60
-        If My_Rsu_hieght <= 45 Then My_Rsu_hieght = 45
+        If My_Rsu_height <= 45 Then My_Rsu_height = 45
 
-        Dim Rec As New RectangleF(0, 0, My_Rsu_width, My_Rsu_hieght)
-        Dim bmp As New Bitmap(My_Rsu_width, My_Rsu_hieght)
+        Dim Rec As New RectangleF(0, 0, My_Rsu_width, My_Rsu_height)
+        Dim bmp As New Bitmap(My_Rsu_width, My_Rsu_height)
 
         Dim g As Graphics = Graphics.FromImage(bmp)
 
@@ -445,8 +445,8 @@ Public Class 範囲選択パネル
             .Top = PN1.AutoScrollPosition.Y
 
             'リサイズのパーツ
-            If My_Rsu_hieght < PN1.Height Then
-                PIC1.Top = (PN1.Height - My_Rsu_hieght) / 2
+            If My_Rsu_height < PN1.Height Then
+                PIC1.Top = (PN1.Height - My_Rsu_height) / 2
             Else
                 PIC1.Location = New Point(0, 0)
             End If
@@ -570,7 +570,7 @@ Public Class 範囲選択パネル
 
     Private Sub PIC1_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PIC1.MouseDown
         If e.Button = Windows.Forms.MouseButtons.Right Or e.Button = Windows.Forms.MouseButtons.Middle Then
-            TextBoxNewSize = New Size(e.X, e.Y)
+            mouseDownOffset = New Size(e.X, e.Y)
 
             mouseDownPoint = New Point(e.X, e.Y)
             ドラッグしてません = True
@@ -615,7 +615,7 @@ Public Class 範囲選択パネル
 
             If Not MyRect.Contains(e.X, e.Y) Then
                 If プラ_m表示倍率 = 1 Then
-                    PIC1.Location = Me.PointToClient(Cursor.Position) - TextBoxNewSize
+                    PIC1.Location = Me.PointToClient(Cursor.Position) - mouseDownOffset
                 End If
 
                 ドラッグしてません = False
@@ -681,21 +681,21 @@ Public Class 範囲選択パネル
 
 
             g.Dispose()
-            Dim My_選択範囲指定高18 As Decimal = (プラ_ePos.Y - プラ_sPos.Y)
-            Dim My_選択範囲指定幅18 As Decimal = (プラ_ePos.X - プラ_sPos.X)
+            Dim My_選択範囲指定高 As Decimal = (プラ_ePos.Y - プラ_sPos.Y)
+            Dim My_選択範囲指定幅 As Decimal = (プラ_ePos.X - プラ_sPos.X)
 
             If プラ指定サイズモードです Then
-                My_選択範囲指定高18 = プラ描画高
-                My_選択範囲指定幅18 = プラ描画幅
+                My_選択範囲指定高 = プラ描画高
+                My_選択範囲指定幅 = プラ描画幅
             Else
-                My_選択範囲指定高18 = (プラ_ePos.Y - プラ_sPos.Y)
-                My_選択範囲指定幅18 = (プラ_ePos.X - プラ_sPos.X)
+                My_選択範囲指定高 = (プラ_ePos.Y - プラ_sPos.Y)
+                My_選択範囲指定幅 = (プラ_ePos.X - プラ_sPos.X)
             End If
 
             If プラ指定サイズモードです Then
-                プラ_PIC内選択範囲レクト = New Rectangle(プラ_ePos.X, プラ_ePos.Y, My_選択範囲指定幅18, My_選択範囲指定高18)
+                プラ_PIC内選択範囲レクト = New Rectangle(プラ_ePos.X, プラ_ePos.Y, My_選択範囲指定幅, My_選択範囲指定高)
             Else
-                If My_選択範囲指定幅18 < 5 Or My_選択範囲指定高18 < 5 Then
+                If My_選択範囲指定幅 < 5 Or My_選択範囲指定高 < 5 Then
                     If プラ_フルスクリーンモードです Then Exit Sub
 
                     If プラ_m表示倍率 = 1 Then
@@ -731,7 +731,7 @@ Public Class 範囲選択パネル
                     Exit Sub
                 End If
 
-                プラ_PIC内選択範囲レクト = New Rectangle(プラ_sPos.X, プラ_sPos.Y, My_選択範囲指定幅18, My_選択範囲指定高18)
+                プラ_PIC内選択範囲レクト = New Rectangle(プラ_sPos.X, プラ_sPos.Y, My_選択範囲指定幅, My_選択範囲指定高)
             End If
 
             プラ_トリミングレクト_元画像サイズ内での位置_次の = 選択範囲レクト_指定画像サイズ内での位置(プラ_トリミングレクト_元画像サイズ内での位置_今の, PIC1.Size, プラ_PIC内選択範囲レクト, プラ_m表示倍率)
@@ -1052,36 +1052,36 @@ Public Class 範囲選択パネル
 
     Public Sub コマンド余白変更チェック()
         '「余白なし」、「余白5」、「余白10」「余白15」「余白20」「余白25」「余白30」「余白40」「余白50」
-        Dim My_选択中余白名 As String = CB余白.Text
-        Dim My_选択中余白数値 As Integer
+        Dim My_選択中余白名 As String = CB余白.Text
+        Dim My_選択中余白数値 As Integer
 
-        Select Case My_选択中余白名
+        Select Case My_選択中余白名
             Case "余白なし"
-                My_选択中余白数値 = 0
+                My_選択中余白数値 = 0
             Case "余白5"
-                My_选択中余白数値 = 5
+                My_選択中余白数値 = 5
             Case "余白10"
-                My_选択中余白数値 = 10
+                My_選択中余白数値 = 10
             Case "余白15"
-                My_选択中余白数値 = 15
+                My_選択中余白数値 = 15
             Case "余白20"
-                My_选択中余白数値 = 20
+                My_選択中余白数値 = 20
             Case "余白25"
-                My_选択中余白数値 = 25
+                My_選択中余白数値 = 25
             Case "余白30"
-                My_选択中余白数値 = 30
+                My_選択中余白数値 = 30
             Case "余白40"
-                My_选択中余白数値 = 40
+                My_選択中余白数値 = 40
             Case "余白50"
-                My_选択中余白数値 = 50
+                My_選択中余白数値 = 50
             Case Else
                 Exit Sub
         End Select
 
-        My.Settings.余白上 = My_选択中余白数値
-        My.Settings.余白下 = My_选択中余白数値
-        My.Settings.余白左 = My_选択中余白数値
-        My.Settings.余白右 = My_选択中余白数値
+        My.Settings.余白上 = My_選択中余白数値
+        My.Settings.余白下 = My_選択中余白数値
+        My.Settings.余白左 = My_選択中余白数値
+        My.Settings.余白右 = My_選択中余白数値
 
         My.Settings.Save()
 
@@ -1131,54 +1131,54 @@ Public Class 範囲選択パネル
     End Sub
 
     Private Sub Bサイズ16_Click(sender As Object, e As EventArgs) Handles Bサイズ16.Click
-        Dim My_サイズ16 As New Size(16, 16)
+        Dim My_サイズ As New Size(16, 16)
 
-        指定サイズモード開始(My_サイズ16)
+        指定サイズモード開始(My_サイズ)
     End Sub
 
     Private Sub Bサイズ24_Click(sender As Object, e As EventArgs) Handles Bサイズ24.Click
-        Dim My_サイズ16 As New Size(24, 24)
+        Dim My_サイズ As New Size(24, 24)
 
-        指定サイズモード開始(My_サイズ16)
+        指定サイズモード開始(My_サイズ)
     End Sub
 
     Private Sub Bサイズ32_Click(sender As Object, e As EventArgs) Handles Bサイズ32.Click
-        Dim My_サイズ16 As New Size(32, 32)
+        Dim My_サイズ As New Size(32, 32)
 
-        指定サイズモード開始(My_サイズ16)
+        指定サイズモード開始(My_サイズ)
     End Sub
 
     Private Sub Bサイズ48_Click(sender As Object, e As EventArgs) Handles Bサイズ48.Click
-        Dim My_サイズ16 As New Size(48, 48)
+        Dim My_サイズ As New Size(48, 48)
 
-        指定サイズモード開始(My_サイズ16)
+        指定サイズモード開始(My_サイズ)
     End Sub
 
     Private Sub Bサイズ64_Click(sender As Object, e As EventArgs) Handles Bサイズ64.Click
-        Dim My_サイズ16 As New Size(64, 64)
+        Dim My_サイズ As New Size(64, 64)
 
-        指定サイズモード開始(My_サイズ16)
+        指定サイズモード開始(My_サイズ)
     End Sub
 
     Private Sub Bサイズ128_Click(sender As Object, e As EventArgs) Handles Bサイズ128.Click
-        Dim My_サイズ16 As New Size(128, 128)
+        Dim My_サイズ As New Size(128, 128)
 
-        指定サイズモード開始(My_サイズ16)
+        指定サイズモード開始(My_サイズ)
     End Sub
 
     Private Sub Bサイズ256_Click(sender As Object, e As EventArgs) Handles Bサイズ256.Click
-        Dim My_サイズ16 As New Size(256, 256)
+        Dim My_サイズ As New Size(256, 256)
 
-        指定サイズモード開始(My_サイズ16)
+        指定サイズモード開始(My_サイズ)
     End Sub
 
     Public Sub コマンドその他のサイズで切抜き開始()
-        Dim My_GUIを日本語に色変更を以下する場合 As New 切抜サイズフォーム(My.Settings.前回切抜幅, My.Settings.前回切抜高)
-        My_GUIを日本語に色変更を以下する場合.ShowDialog()
+        Dim My_サイズフォーム As New 切抜サイズフォーム(My.Settings.前回切抜幅, My.Settings.前回切抜高)
+        My_サイズフォーム.ShowDialog()
 
-        If My_GUIを日本語に色変更を以下する場合.OKです Then
-            My.Settings.前回切抜幅 = My_GUIを日本語に色変更を以下する場合.決定幅
-            My.Settings.前回切抜高 = My_GUIを日本語に色変更を以下する場合.決定高
+        If My_サイズフォーム.OKです Then
+            My.Settings.前回切抜幅 = My_サイズフォーム.決定幅
+            My.Settings.前回切抜高 = My_サイズフォーム.決定高
             My.Settings.Save()
             コマンド前回サイズで切抜き開始()
         Else
@@ -1186,8 +1186,8 @@ Public Class 範囲選択パネル
     End Sub
 
     Public Sub コマンド前回サイズで切抜き開始()
-        Dim My_サイズ16 As New Size(My.Settings.前回切抜幅, My.Settings.前回切抜高)
-        指定サイズモード開始(My_サイズ16)
+        Dim My_サイズ As New Size(My.Settings.前回切抜幅, My.Settings.前回切抜高)
+        指定サイズモード開始(My_サイズ)
     End Sub
 
     Private Sub Bサイズ他_Click(sender As Object, e As EventArgs) Handles Bサイズ他.Click

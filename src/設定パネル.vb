@@ -366,15 +366,15 @@ Public Class 設定パネル
     End Sub
 
     Public Sub 呼出コマンド_モニター指定ダイアログ()
-        Using frm6 As New モニター選択ダイアログ
+        Using ダイアログ As New モニター選択ダイアログ
 
-            If frm6.ShowDialog() = DialogResult.OK Then
+            If ダイアログ.ShowDialog() = DialogResult.OK Then
 
 
-                If frm6.呼出ID = -1 Then Exit Sub
+                If ダイアログ.呼出ID = -1 Then Exit Sub
 
-                Dim i As Integer = frm6.呼出ID
-                オリジナル.Default.モニタリスト(i).表示倍率 = frm6.指定倍率
+                Dim i As Integer = ダイアログ.呼出ID
+                オリジナル.Default.モニタリスト(i).表示倍率 = ダイアログ.指定倍率
                 オリジナル.Default.Save()
 
                 共通モジュール.共通コマンドモニタリスト更新()
