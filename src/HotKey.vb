@@ -12,7 +12,7 @@ Class HotKey
         ' Keys holds the key code in the low 16 bits and modifier flags in the high 16 bits; for
         ' example, Keys.Control Or Keys.P (&H20050) gives keyValue &H50 and modifiers 2. Shift and
         ' Alt trade places: the hotkey flags are Alt 1, Control 2, Shift 4.
-        Dim keyValue As Integer = key And Not (-65536)
+        Dim keyValue As Integer = key And Keys.KeyCode
         Dim modifiers As Integer = ((key And Keys.Shift) >> 14) Or ((key And Keys.Control) >> 16) Or ((key And Keys.Alt) >> 18)
         ' Packs modifiers in the low word and the key in the high word, the same layout WM_HOTKEY
         ' delivers in its lParam.
@@ -42,10 +42,7 @@ Class HotKey
             End If
         Catch ex As Exception
         End Try
-        Try
-            hWnd = IntPtr.Zero
-        Catch ex As Exception
-        End Try
+        hWnd = IntPtr.Zero
     End Sub
 
     Public ReadOnly Property LParam() As IntPtr

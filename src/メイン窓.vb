@@ -200,7 +200,7 @@ Public Class メイン窓
     Public Sub セット画像サブ()
         ' This fallback copies only the primary screen from its top-left corner, so other monitors
         ' are not included.
-        Dim bmp As Bitmap = New Bitmap(Windows.Forms.Screen.PrimaryScreen.Bounds.Width, System.Windows.Forms.Screen.PrimaryScreen.Bounds.Height)
+        Dim bmp As New Bitmap(Screen.PrimaryScreen.Bounds.Width, Screen.PrimaryScreen.Bounds.Height)
         Dim g As Graphics = Graphics.FromImage(bmp)
         g.CopyFromScreen(New Point(0, 0), New Point(0, 0), bmp.Size)
         g.Dispose()
@@ -221,7 +221,7 @@ Public Class メイン窓
             Dim img1 As System.Drawing.Image = iData1.GetData(DataFormats.Bitmap)
             If Not (img1 Is Nothing) Then
                 'Bitmap形式であれば、Bitmapを取得する
-                セット全体画像(iData1.GetData(DataFormats.Bitmap))
+                セット全体画像(img1)
             Else
                 セット画像サブ()
             End If
@@ -237,7 +237,7 @@ Public Class メイン窓
             Dim img2 As System.Drawing.Image = iData2.GetData(DataFormats.Bitmap)
             If Not (img2 Is Nothing) Then
                 'Bitmap形式であれば、Bitmapを取得する
-                セット活動画像(iData2.GetData(DataFormats.Bitmap))
+                セット活動画像(img2)
             End If
         End If
         'クリップボード空に
@@ -512,15 +512,9 @@ Public Class メイン窓
 
     Public Sub 呼び出しコマンドCMS()
         If プラ二重起動防止スキャン中です Then Return
-        Dim mouse_pos_X As Integer
-        Dim mouse_pos_Y As Integer
-        ' カーソルの現在位置をスクリーン座標で取得
-        Dim pnt As Point = Cursor.Position()
-        mouse_pos_X = pnt.X
-        mouse_pos_Y = pnt.Y
         ' The menu opens at the cursor in screen coordinates, which works both from the tray icon
         ' and from the toolbar button.
-        Me.CMSメイン.Show(New Point(mouse_pos_X, mouse_pos_Y))
+        Me.CMSメイン.Show(Cursor.Position)
     End Sub
 
     Private Sub NotifyIcon1_MouseClick(sender As Object, e As MouseEventArgs) Handles NotifyIcon1.MouseClick

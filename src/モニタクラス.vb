@@ -57,8 +57,7 @@ Public Class モニタクラス
     End Function
 
     Public Function 画面レクトサイズ倍率反映() As Size
-        Dim サイズ As New Size(幅倍率反映(), 高倍率反映())
-        Return サイズ
+        Return New Size(幅倍率反映(), 高倍率反映())
     End Function
 
     Public Function 画面レクトWIN座標倍率反映() As Rectangle

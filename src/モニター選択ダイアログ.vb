@@ -73,16 +73,10 @@ Public Class モニター選択ダイアログ
     End Sub
 
     Private Sub モニターダイアログ呼び出し(sender As Object, e As EventArgs)
-        Dim xLab = CType(sender, Label)
-        Dim i呼出ID As Integer = xLab.Tag
-        Me.呼出ID = i呼出ID
-
-        Dim posマウス = System.Windows.Forms.Cursor.Position
-        Dim i = posマウス.X
-        Dim i2 = posマウス.Y
+        Me.呼出ID = CType(sender, Label).Tag
 
         ' Cursor.Position is in screen coordinates, so the menu opens where the click happened.
-        CMS倍率.Show(New Point(i, i2))
+        CMS倍率.Show(Cursor.Position)
     End Sub
 
     Private Sub Cancel_Button_Click(sender As Object, e As EventArgs) Handles Cancel_Button.Click

@@ -10,10 +10,8 @@ Partial Module 共通モジュール
         End If
         ' The path to open is passed as the program argument; an empty string starts it with no
         ' argument.
-        Dim PXPのパス As String = My.Settings.PXPのパス
-
         '起動
-        System.Diagnostics.Process.Start(PXPのパス, パス)
+        System.Diagnostics.Process.Start(My.Settings.PXPのパス, パス)
     End Sub
     '-----------------------------------------------------------------------
     Friend Sub 共通コマンド保存先開く()

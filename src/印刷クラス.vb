@@ -69,7 +69,7 @@ Public Class 印刷クラス
 
         ' When no matching paper is found, the page setup dialog is shown before printing, except
         ' for PDF.
-        For Each サイズ As Object In モジュ_PD.PrinterSettings.PaperSizes
+        For Each サイズ As PaperSize In モジュ_PD.PrinterSettings.PaperSizes
             If サイズ.Kind = ペーパーサイズ Then
                 モジュ_PD.DefaultPageSettings.PaperSize = サイズ
                 判定普通サイズあり = False
@@ -87,14 +87,14 @@ Public Class 印刷クラス
         Select Case 引縦横指定
 
             Case 縦横指定.タテ
-                モジュ_PD.DefaultPageSettings.Landscape = False 'A4-ok
+                モジュ_PD.DefaultPageSettings.Landscape = False
             Case 縦横指定.ヨコ
-                モジュ_PD.DefaultPageSettings.Landscape = True 'A4-ok
+                モジュ_PD.DefaultPageSettings.Landscape = True
             ' Orientation follows the image: portrait only when taller than wide, so square images
             ' print landscape.
             Case Else
                 If 判定こっちが高い = False Then
-                    モジュ_PD.DefaultPageSettings.Landscape = True 'A4-ok
+                    モジュ_PD.DefaultPageSettings.Landscape = True
                 Else
                     If 判定こっちが高い = True Then
                         モジュ_PD.DefaultPageSettings.Landscape = False
@@ -131,9 +131,7 @@ Public Class 印刷クラス
     ''' </summary>
     Private Sub ノーマル印刷処理単数(ByVal sender As Object, ByVal e As PrintPageEventArgs)
 
-        Dim axis_y As Integer = プラ_印刷イメージ.Height '印刷する画像の縦サイズ
-        Dim axis_x As Integer = プラ_印刷イメージ.Width '印刷する画像の横サイズ
-        Dim 画像サイズ As New Drawing.Size(axis_x, axis_y)
+        Dim 画像サイズ As Size = プラ_印刷イメージ.Size '印刷する画像のサイズ
 
         'マージンの設定による印刷可能範囲を取得
         Dim マージン内 As Rectangle = マージンバウンズ(e) '許可された範囲（rectをぬく）
@@ -174,8 +172,7 @@ Public Class 印刷クラス
         Dim 右 As Integer = CInt((My.Settings.余白右 - 3) * 100 / 25.4)
         Dim 上 As Integer = CInt((My.Settings.余白上 - 3) * 100 / 25.4)
         Dim 下 As Integer = CInt((My.Settings.余白下 - 3) * 100 / 25.4)
-        Dim マージン内 = New Rectangle(CInt(rectMargin.X + 左), CInt(rectMargin.Y + 上), CInt(rectMargin.Width - 左 - 右), CInt(rectMargin.Height - 上 - 下))
-        Return マージン内
+        Return New Rectangle(CInt(rectMargin.X + 左), CInt(rectMargin.Y + 上), CInt(rectMargin.Width - 左 - 右), CInt(rectMargin.Height - 上 - 下))
 
     End Function
 End Class

@@ -71,8 +71,6 @@ Module 標準
     '-----------------------------------------------------------------------
     Public Function パス取得今日の保存先フォルダ() As String
         '-----------------------------------------------------------------------
-        Dim 結果パス As String = "失敗"
-
         Dim 基本フォルダ As String
         Dim 日付 As DateTime = DateTime.Now
         Dim 日付フォルダ As String = 日付.ToString("yyyy-MM-dd")
@@ -90,9 +88,7 @@ Module 標準
                 基本フォルダ = IO.Path.Combine(モジュパスデスクトップ, フォルダパス)
         End Select
 
-        結果パス = 基本フォルダ
-
-        Return 結果パス
+        Return 基本フォルダ
     End Function
     '-----------------------------------------------------------------------
     Public Function 判定整数かどうか(文字列 As String) As Boolean

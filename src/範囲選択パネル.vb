@@ -92,16 +92,13 @@ Public Class 範囲選択パネル
                 プラ_PIC内選択範囲レクト = New Rectangle(My_Temp_真X, My_Temp_真Y, My_Temp_w, My_Temp_h)
 
                 プラ_トリミングレクト_元画像サイズ内での位置_次の = My_Mo.画面レクト原点座標倍率反映(モジュ全画面レクトWIN座標倍率反映)
-                Dim My_Temp_真Left As Integer = プラ_トリミングレクト_元画像サイズ内での位置_次の.Left * -1
-                Dim My_Temp_真Top As Integer = プラ_トリミングレクト_元画像サイズ内での位置_次の.Top * -1
 
                 プラ_現在表示画面のソース画像 = モジュ全体スキャン
 
                 プラ_トリミングレクト_元画像サイズ内での位置_今の = プラ_トリミングレクト_元画像サイズ内での位置_次の
                 モジュ今表示モニターpx画像 = 無劣化トリミングイメージ(プラ_現在表示画面のソース画像, プラ_トリミングレクト_元画像サイズ内での位置_今の)
 
-                Dim My_Temp_高 As Bitmap = 高画質縮小画像取得_fromイメージ(モジュ今表示モニターpx画像, My_Temp_w, My_Temp_h)
-                PIC1.Image = My_Temp_高
+                PIC1.Image = 高画質縮小画像取得_fromイメージ(モジュ今表示モニターpx画像, My_Temp_w, My_Temp_h)
 
                 Me.ResumeLayout()
                 PIC1.Location = New Point(0, 0)
@@ -510,9 +507,7 @@ Public Class 範囲選択パネル
 
         プラ_トリミングレクト_元画像サイズ内での位置_今の = My_Moニター.画面レクト原点座標倍率反映(モジュ全画面レクトWIN座標倍率反映)
         セット_現在表示画面のソース画像(モジュ全体スキャン)
-        Dim My_Temp As Image = 無劣化トリミングイメージ(プラ_現在表示画面のソース画像, プラ_トリミングレクト_元画像サイズ内での位置_今の)
-
-        InitializeImage(My_Temp)
+        InitializeImage(無劣化トリミングイメージ(プラ_現在表示画面のソース画像, プラ_トリミングレクト_元画像サイズ内での位置_今の))
         コマンド左強調()
         コマンドメッセージ切替("モニターごとに表示します。表示が変なときは解像度ボタンで調整")
     End Sub
@@ -897,8 +892,7 @@ Public Class 範囲選択パネル
     End Sub
 
     Private Sub B表示範囲印刷_Click(sender As Object, e As EventArgs) Handles B表示範囲印刷.Click
-        Dim My_ボックスの値 As MsgBoxResult = MsgBox("現在の表示範囲を印刷しますか？", MsgBoxStyle.YesNo, "確認")
-        If My_ボックスの値 = MsgBoxResult.Yes Then
+        If MsgBox("現在の表示範囲を印刷しますか？", MsgBoxStyle.YesNo, "確認") = MsgBoxResult.Yes Then
 
             コマンド印刷表示範囲()
         End If
@@ -1215,14 +1209,9 @@ Public Class 範囲選択パネル
     End Sub
 
     Public Sub 呼出コマンドCMS右クリ()
-        Dim My_Pos As Point = Cursor.Position
-
-        Dim My_カーソルX As Integer = My_Pos.X
-        Dim My_カーソルY As Integer = My_Pos.Y
-
         B前回サイズ.Text = "前回サイズで選択_" & My.Settings.前回切抜幅.ToString() & "×" & My.Settings.前回切抜高.ToString()
 
-        CMS右クリック.Show(New Point(My_カーソルX, My_カーソルY))
+        CMS右クリック.Show(Cursor.Position)
 
     End Sub
 
@@ -1302,8 +1291,7 @@ Public Class 範囲選択パネル
     End Sub
 
     Private Sub PIC1_MouseHover(sender As Object, e As EventArgs) Handles PIC1.MouseHover
-        Dim My_Form As Form = Form.ActiveForm()
-        If IsNothing(My_Form) Then
+        If IsNothing(Form.ActiveForm()) Then
         Else
             Me.Activate()
         End If

@@ -25,9 +25,9 @@ Public Class 設定パネル
         R縦横ヨコ.Checked = False
         R縦横自動.Checked = False
         Select Case パブ用紙向き
-            Case 0
+            Case 縦横指定.タテ
                 R縦横タテ.Checked = True
-            Case 1
+            Case 縦横指定.ヨコ
                 R縦横ヨコ.Checked = True
             Case Else
                 R縦横自動.Checked = True
@@ -373,8 +373,7 @@ Public Class 設定パネル
 
                 If ダイアログ.呼出ID = -1 Then Exit Sub
 
-                Dim i As Integer = ダイアログ.呼出ID
-                オリジナル.Default.モニタリスト(i).表示倍率 = ダイアログ.指定倍率
+                オリジナル.Default.モニタリスト(ダイアログ.呼出ID).表示倍率 = ダイアログ.指定倍率
                 オリジナル.Default.Save()
 
                 共通モジュール.共通コマンドモニタリスト更新()
@@ -418,12 +417,12 @@ Public Class 設定パネル
     End Sub
 
     Private Sub R縦横タテ_MouseDown(sender As Object, e As MouseEventArgs) Handles R縦横タテ.MouseDown
-        パブ用紙向き = 0
+        パブ用紙向き = 縦横指定.タテ
         画面更新()
     End Sub
 
     Private Sub R縦横ヨコ_MouseDown(sender As Object, e As MouseEventArgs) Handles R縦横ヨコ.MouseDown
-        パブ用紙向き = 1
+        パブ用紙向き = 縦横指定.ヨコ
         画面更新()
     End Sub
 
