@@ -64,7 +64,7 @@ Public Class メイン窓
         カーソルクロス = Cursors.Cross
         カーソル閉じた手 = New Cursor(assembly.GetManifestResourceStream("GAMEPURI.マウス閉じた手.cur"))
         カーソル開いた手 = New Cursor(assembly.GetManifestResourceStream("GAMEPURI.マウス開いた手.cur"))
-        モジュCPen.DashStyle() = Drawing2D.DashStyle.Dash
+        モジュCPen.DashStyle = Drawing2D.DashStyle.Dash
         Dim DI As New System.IO.DirectoryInfo(モジュパスデスクトップ)
         ' The Downloads path is built beside the desktop folder, under its parent user folder, so
         ' it depends on the desktop folder's location.
@@ -104,30 +104,30 @@ Public Class メイン窓
                 ショートカットstr2 = "　　Ctrl+F8"
         End Select
 
-        Me.TBスタート今すぐ.Text() = "今すぐ画面スキャン" & ショートカットstr1
-        Me.TBスタートフルスクリーン.Text() = "フルスクリーンスキャン" & ショートカットstr2
+        Me.TBスタート今すぐ.Text = "今すぐ画面スキャン" & ショートカットstr1
+        Me.TBスタートフルスクリーン.Text = "フルスクリーンスキャン" & ショートカットstr2
     End Sub
 
     Public Sub メッセージコマンドアイコン説明()
-        MsgBox("－－－－－－－－－－－－－－－" & Chr(13) & Chr(10) &
-            "★初回説明★" & Chr(13) & Chr(10) &
-            "－－－－－－－－－－－－－－－" & Chr(13) & Chr(10) &
-            Chr(13) & Chr(10) &
-            "タスクトレイの中で待機します" & Chr(13) & Chr(10))
-        MsgBox("－－－－－－－－－－－－－－－" & Chr(13) & Chr(10) &
-            "★初回説明★" & Chr(13) & Chr(10) &
-            "－－－－－－－－－－－－－－－" & Chr(13) & Chr(10) &
-            Chr(13) & Chr(10) &
-            "最初、タスクトレイのアイコンは隠れています" & Chr(13) & Chr(10) &
-            Chr(13) & Chr(10) &
-            Chr(13) & Chr(10) &
-            "【表示方法】" & Chr(13) & Chr(10) &
-            "画面端部の「　⌃　」をクリック" & Chr(13) & Chr(10) &
-            Chr(13) & Chr(10) &
-            Chr(13) & Chr(10) &
-            "【常時表示する方法】" & Chr(13) & Chr(10) &
-            "１．タスクバーを右クリック" & Chr(13) & Chr(10) &
-            "２．「タスクバーの設定」" & Chr(13) & Chr(10) &
+        MsgBox("－－－－－－－－－－－－－－－" & vbCrLf &
+            "★初回説明★" & vbCrLf &
+            "－－－－－－－－－－－－－－－" & vbCrLf &
+            vbCrLf &
+            "タスクトレイの中で待機します" & vbCrLf)
+        MsgBox("－－－－－－－－－－－－－－－" & vbCrLf &
+            "★初回説明★" & vbCrLf &
+            "－－－－－－－－－－－－－－－" & vbCrLf &
+            vbCrLf &
+            "最初、タスクトレイのアイコンは隠れています" & vbCrLf &
+            vbCrLf &
+            vbCrLf &
+            "【表示方法】" & vbCrLf &
+            "画面端部の「　⌃　」をクリック" & vbCrLf &
+            vbCrLf &
+            vbCrLf &
+            "【常時表示する方法】" & vbCrLf &
+            "１．タスクバーを右クリック" & vbCrLf &
+            "２．「タスクバーの設定」" & vbCrLf &
             "３．下のほう「表示するアイコンを選択」")
     End Sub
 
@@ -161,13 +161,13 @@ Public Class メイン窓
                     If IsNothing(モジュ全体スキャン) Then
                         If 連続失敗 = False Then
                             連続失敗 = True
-                            MsgBox("うまく画像を取得できませんでした。" & Chr(13) & Chr(10) &
+                            MsgBox("うまく画像を取得できませんでした。" & vbCrLf &
                                    "もう一度やってみてください。")
                             Call 最小化()
                             Return
                         Else
                             If 連続失敗 = True Then
-                                MsgBox("一度アプリを終了しますので、" & Chr(13) & Chr(10) &
+                                MsgBox("一度アプリを終了しますので、" & vbCrLf &
                                        "アプリを再起動してください"
                                 )
                                 End
@@ -188,8 +188,8 @@ Public Class メイン窓
             Call 画面更新()
             L説明.Text = "最小化でタスクトレイで使うのがオススメです♪"
         Catch ex As Exception
-            MsgBox("うまく画像を取得できませんでした。" & Chr(13) & Chr(10) &
-            "連続使用の際にたまに起きるエラーが改善できていません。" & Chr(13) & Chr(10) &
+            MsgBox("うまく画像を取得できませんでした。" & vbCrLf &
+            "連続使用の際にたまに起きるエラーが改善できていません。" & vbCrLf &
                    "繰り返し失敗する場合はアプリを再起動してください。"
                )
         Finally
@@ -301,7 +301,7 @@ Public Class メイン窓
                 オリジナル.Default.Reset()
                 My.Settings.Save()
                 オリジナル.Default.Save()
-                MsgBox("設定を初期化しました。" & Chr(13) & Chr(10) & "再起動してください")
+                MsgBox("設定を初期化しました。" & vbCrLf & "再起動してください")
                 Me.Close()
                 End
         End Select
@@ -331,21 +331,20 @@ Public Class メイン窓
         ' タイマー is an extra delay in milliseconds after the fixed 500; every caller shown passes 0.
         System.Threading.Thread.Sleep(タイマー)
         Try
-            ' Sends Win+Shift+S: &H5B is the left Windows key, &H10 is Shift, &H53 is S, and flag
-            ' &H2 releases each key. The screen is then taken by the Windows snipping overlay, not
-            ' by this app's clipboard capture.
-            keybd_event(&H5B&, 0&, 0&, 0&)
-            keybd_event(&H10&, 0&, 0&, 0&)
-            keybd_event(&H53&, 0&, 0&, 0&)
-            keybd_event(&H5B&, 0&, &H2&, 0&)
-            keybd_event(&H10&, 0&, &H2&, 0&)
-            keybd_event(&H53&, 0&, &H2&, 0&)
+            ' Sends Win+Shift+S; flag &H2 releases each key. The screen is then taken by the Windows
+            ' snipping overlay, not by this app's clipboard capture.
+            keybd_event(Keys.LWin, 0, 0, 0)
+            keybd_event(Keys.ShiftKey, 0, 0, 0)
+            keybd_event(Keys.S, 0, 0, 0)
+            keybd_event(Keys.LWin, 0, &H2, 0)
+            keybd_event(Keys.ShiftKey, 0, &H2, 0)
+            keybd_event(Keys.S, 0, &H2, 0)
         Catch ex As Exception
             Try
                 ' If any key-down fails, the keys are released again so none stays held.
-                keybd_event(&H5B&, 0&, &H2&, 0&)
-                keybd_event(&H10&, 0&, &H2&, 0&)
-                keybd_event(&H53&, 0&, &H2&, 0&)
+                keybd_event(Keys.LWin, 0, &H2, 0)
+                keybd_event(Keys.ShiftKey, 0, &H2, 0)
+                keybd_event(Keys.S, 0, &H2, 0)
             Catch ex2 As Exception
             End Try
             MsgBox("画面読み込みに失敗しました")
@@ -397,9 +396,9 @@ Public Class メイン窓
         Catch ex As Exception
             ' A registration failure turns shortcuts off, saves that setting and closes the form,
             ' so the next start does not hit the same conflict.
-            MsgBox("ショートカットキーを登録できませんでした。" & Chr(13) & Chr(10) &
+            MsgBox("ショートカットキーを登録できませんでした。" & vbCrLf &
             "他のソフトと競合しているかもしれません。")
-            MsgBox("再起動して、キー設定を変更してください。" & Chr(13) & Chr(10) &
+            MsgBox("再起動して、キー設定を変更してください。" & vbCrLf &
             "一旦、ショートカット機能をオフにしてソフトを終了します。")
             MsgBox("再起動してください。")
             My.Settings.判定ショートカット使う = False

@@ -781,7 +781,7 @@ Public Class 範囲選択パネル
         Try
             印刷オブジェクト.ノーマル写真印刷(My_元小, プラ縦横指定)
         Catch ex As Exception
-            MsgBox("印刷できませんでした。" & Chr(13) & Chr(10) & ex.Message)
+            MsgBox("印刷できませんでした。" & vbCrLf & ex.Message)
             Exit Sub
         End Try
         終わっていいですか("選択範囲を印刷しました")
@@ -853,9 +853,9 @@ Public Class 範囲選択パネル
             Dim My_Hさ As Integer = .Height + 100 + My_拡大幅上
             If My_Tさ + My_Hさ > My_ME_高 Then My_Hさ = My_ME_高 - My_Tさ
 
-            Dim Mytemp As New Rectangle(My_Lさ, My_Tさ, My_Wさ, My_Hさ)
-            プラ_トリミングレクト_元画像サイズ内での位置_次の = Mytemp
-            プラ_トリミングレクト_元画像サイズ内での位置_今の = Mytemp
+            Dim My_広げた範囲 As New Rectangle(My_Lさ, My_Tさ, My_Wさ, My_Hさ)
+            プラ_トリミングレクト_元画像サイズ内での位置_次の = My_広げた範囲
+            プラ_トリミングレクト_元画像サイズ内での位置_今の = My_広げた範囲
         End With
 
         モジュ今表示モニターpx画像 = 無劣化トリミングイメージ(プラ_現在表示画面のソース画像, プラ_トリミングレクト_元画像サイズ内での位置_今の)
@@ -1003,7 +1003,7 @@ Public Class 範囲選択パネル
         Try
             印刷オブジェクト.ノーマル写真印刷(モジュ今表示モニターpx画像, プラ縦横指定)
         Catch ex As Exception
-            MsgBox("印刷できませんでした。" & Chr(13) & Chr(10) & ex.Message)
+            MsgBox("印刷できませんでした。" & vbCrLf & ex.Message)
             Exit Sub
         End Try
         終わっていいですか("表示画面を印刷しました")
@@ -1291,7 +1291,7 @@ Public Class 範囲選択パネル
     End Sub
 
     Private Sub PIC1_MouseHover(sender As Object, e As EventArgs) Handles PIC1.MouseHover
-        If IsNothing(Form.ActiveForm()) Then
+        If IsNothing(Form.ActiveForm) Then
         Else
             Me.Activate()
         End If
